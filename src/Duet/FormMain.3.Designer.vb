@@ -1,0 +1,69 @@
+Namespace DUET
+Partial Class FormMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txTimeB5 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeA5 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeB4 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeA4 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeC3 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeC2 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeC1 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeB3 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeA3 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeB2 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeA2 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeB1 As System.Windows.Forms.TextBox
+    Friend WithEvents txTimeA1 As System.Windows.Forms.TextBox
+    Friend WithEvents pnTimeSector As System.Windows.Forms.Panel
+    Friend WithEvents txSectorC9 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC8 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC7 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB9 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB8 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB7 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA9 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA8 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA7 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC6 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC5 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC4 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB6 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA6 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB5 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA5 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB4 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA4 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC3 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC2 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorC1 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB3 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA3 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB2 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA2 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorB1 As System.Windows.Forms.TextBox
+    Friend WithEvents txSectorA1 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA1 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA2 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA3 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA4 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA9 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA8 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA7 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA6 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointA5 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB9 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB8 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB7 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB6 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB5 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB4 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB3 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB2 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB1 As System.Windows.Forms.TextBox
+    Friend WithEvents txPointB0 As System.Windows.Forms.TextBox
+    Friend WithEvents btSectorA9 As System.Windows.Forms.Button
+    Friend WithEvents btSectorB9 As System.Windows.Forms.Button
+    Friend WithEvents btSectorB8 As System.Windows.Forms.Button
+End Class
+End Namespace
