@@ -48,6 +48,12 @@ Partial Public Class FormMain
         ' イベントリスト更新
         SetComboEventTitle()
 
+        ' 区間ボタンの右クリックで区間タイム操作を開く
+        For i As Integer = 1 To 18
+            AddHandler CType(Controls.Find("btSectorA" & i, True)(0), Button).MouseUp, AddressOf btSector_MouseUp
+            AddHandler CType(Controls.Find("btSectorB" & i, True)(0), Button).MouseUp, AddressOf btSector_MouseUp
+        Next
+
         '現在日時をセット
         Me.dtpFolderDate.Value = DateTime.Now
 
@@ -115,6 +121,75 @@ Partial Public Class FormMain
         End
     End Sub
 
+
+#End Region
+
+#Region "情報・イベント"
+
+    ''' <summary>
+    ''' 情報欄に製品名とバージョンを表示
+    ''' </summary>
+    Private Sub GetInformation()
+        tbInformation.Text = Language.Version_Form_Text(intLang) & " Ver." & Constant.VERSION
+    End Sub
+
+    ''' <summary>
+    ''' 日付フォルダのイベント名を表示
+    ''' </summary>
+    Private Sub SetEventTitle()
+        Dim strFile As String = IO.Path.Combine(GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"), Constant.EVENT_TITLE_FILENAME)
+        txEventTitle.Text = If(IO.File.Exists(strFile), IO.File.ReadAllText(strFile), "")
+    End Sub
+
+    ''' <summary>
+    ''' イベント名のある日付を新しい順に最大10件、一覧に表示
+    ''' </summary>
+    Private Sub SetComboEventTitle()
+        cbEventTitle.Items.Clear()
+        Dim strMain As String = GetRegistry("MAIN_DIRECTORY")
+        If strMain = "" OrElse Not IO.Directory.Exists(strMain) Then Exit Sub
+
+        Dim dtDay As DateTime
+        Dim strDays As New List(Of String)
+        For Each strDir As String In IO.Directory.GetDirectories(strMain)
+            Dim strFile As String = IO.Path.Combine(strDir, Constant.EVENT_TITLE_FILENAME)
+            If DateTime.TryParseExact(IO.Path.GetFileName(strDir), "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, dtDay) _
+                AndAlso IO.File.Exists(strFile) AndAlso IO.File.ReadAllText(strFile) <> "" Then strDays.Add(IO.Path.GetFileName(strDir))
+        Next
+        strDays.Sort()
+        strDays.Reverse()
+
+        For Each strDay As String In strDays
+            If cbEventTitle.Items.Count = 10 Then
+                cbEventTitle.Items.Add(New Constant.ComboItem(Language.Main_EventCombo_Over(intLang), ""))
+                Exit For
+            End If
+            Dim strTitle As String = IO.File.ReadAllText(IO.Path.Combine(strMain, strDay, Constant.EVENT_TITLE_FILENAME))
+            cbEventTitle.Items.Add(New Constant.ComboItem(DateTime.ParseExact(strDay, "yyyyMMdd", Nothing).ToString("yyyy/MM/dd") & " " & strTitle, strDay))
+        Next
+    End Sub
+
+    ' イベント名を日付フォルダに保存
+    Private Sub txEventTitle_Leave(sender As Object, e As EventArgs) Handles txEventTitle.Leave
+        Try
+            Dim strDir As String = IO.Path.Combine(GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"))
+            IO.Directory.CreateDirectory(strDir)
+            IO.File.WriteAllText(IO.Path.Combine(strDir, Constant.EVENT_TITLE_FILENAME), txEventTitle.Text)
+            SetComboEventTitle()
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ' 選択したイベントの日付に移動
+    Private Sub cbEventTitle_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbEventTitle.SelectedIndexChanged
+        If cbEventTitle.SelectedIndex < 0 Then Exit Sub
+        Dim strDay As String = DirectCast(cbEventTitle.SelectedItem, Constant.ComboItem).Value
+        If strDay <> "" Then dtpFolderDate.Value = DateTime.ParseExact(strDay, "yyyyMMdd", Nothing)
+    End Sub
+
+    Private Sub dtpFolderDate_ValueChanged(sender As Object, e As EventArgs) Handles dtpFolderDate.ValueChanged
+        SetEventTitle()
+    End Sub
 
 #End Region
 

@@ -143,169 +143,174 @@ Partial Public Class FormMain
     ''' Loads side A from a .cve file. This handler serves btLoadA and mirrors btLoadB_Click.
     ''' </summary>
     Private Sub btLoad_Click(sender As System.Object, e As System.EventArgs) Handles btLoadA.Click
+        Dim dialog As New OpenFileDialog
+        Dim folderPath As String = System.IO.Path.Combine(Common.GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"))
+        dialog.InitialDirectory = folderPath
+        dialog.Filter = Language.Main_Load_Filter(intLang)
+        dialog.FilterIndex = 2
+        dialog.Title = Language.Main_Load_Title(intLang)
+        dialog.RestoreDirectory = True
+        If dialog.ShowDialog = DialogResult.OK Then LoadCveA(dialog.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Loads side A from the .cve file FileName: the load button and the time table call it.
+    ''' </summary>
+    Public Sub LoadCveA(ByVal FileName As String)
         ' Paired with ResumeLayout at the early return and at the end, so the many field updates
         ' lay out once.
         SuspendLayout()
 
         Try
             Dim fileNumer As Integer
-            Dim dialog As New OpenFileDialog
-            Dim folderPath As String = System.IO.Path.Combine(Common.GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"))
-            dialog.InitialDirectory = folderPath
-            dialog.Filter = Language.Main_Load_Filter(intLang)
-            dialog.FilterIndex = 2
-            dialog.Title = Language.Main_Load_Title(intLang)
-            dialog.RestoreDirectory = True
-            If dialog.ShowDialog = DialogResult.OK Then
 
-                'Cve以外の拡張子はスキップ
-                If Not System.IO.Path.GetExtension(dialog.FileName) = ".cve" Then
-                    ResumeLayout()
-                    Return
-                End If
+            'Cve以外の拡張子はスキップ
+            If Not System.IO.Path.GetExtension(FileName) = ".cve" Then
+                ResumeLayout()
+                Return
+            End If
 
-                ' Clearing happens only after the extension check, so a rejected selection leaves
-                ' side A untouched. It also comes before reading, so no value from the previous
-                ' file survives. Clear_A blanks tbCVEFileNameA, which is why that field is set
-                ' right after.
-                Clear_A()
+            ' Clearing happens only after the extension check, so a rejected selection leaves
+            ' side A untouched. It also comes before reading, so no value from the previous
+            ' file survives. Clear_A blanks tbCVEFileNameA, which is why that field is set
+            ' right after.
+            Clear_A()
 
-                tbCVEFileNameA.Text = dialog.FileName
-                fileNumer = FreeFile()
-                FileOpen(fileNumer, dialog.FileName, OpenMode.Input)
-                Dim count As Integer = 0
-                Dim strBuf As String
-                ' Lines past index 32 are ignored. A shorter file leaves the remaining fields as
-                ' Clear_A left them, because nothing is assigned for the missing indexes.
-                While (Not EOF(fileNumer))
-                    strBuf = LineInput(fileNumer)
-                    If count = 0 Then
-                        If strBuf = "" Then
-                            txtFileName1.Text = ""
-                            tbFileNameA.Text = ""
+            tbCVEFileNameA.Text = FileName
+            fileNumer = FreeFile()
+            FileOpen(fileNumer, FileName, OpenMode.Input)
+            Dim count As Integer = 0
+            Dim strBuf As String
+            ' Lines past index 32 are ignored. A shorter file leaves the remaining fields as
+            ' Clear_A left them, because nothing is assigned for the missing indexes.
+            While (Not EOF(fileNumer))
+                strBuf = LineInput(fileNumer)
+                If count = 0 Then
+                    If strBuf = "" Then
+                        txtFileName1.Text = ""
+                        tbFileNameA.Text = ""
+                    Else
+                        ' Resolves the stored video path in three steps. First the stored
+                        ' absolute path; then the same file name in the folder of the chosen
+                        ' .cve file, for a folder moved as a whole; then the user is asked.
+                        ' Cancelling leaves side A with no video.
+                        If System.IO.File.Exists(strBuf) Then
+                            txtFileName1.Text = strBuf
+                            tbFileNameA.Text = System.IO.Path.GetFileNameWithoutExtension(strBuf)
                         Else
-                            ' Resolves the stored video path in three steps. First the stored
-                            ' absolute path; then the same file name in the folder of the chosen
-                            ' .cve file, for a folder moved as a whole; then the user is asked.
-                            ' Cancelling leaves side A with no video.
-                            If System.IO.File.Exists(strBuf) Then
-                                txtFileName1.Text = strBuf
-                                tbFileNameA.Text = System.IO.Path.GetFileNameWithoutExtension(strBuf)
-                            Else
-                                Dim fname As String
-                                Dim fdir As String
-                                Dim path As String
-                                fname = System.IO.Path.GetFileName(strBuf)
-                                fdir = System.IO.Path.GetDirectoryName(dialog.FileName)
-                                path = System.IO.Path.Combine(fdir, fname)
+                            Dim fname As String
+                            Dim fdir As String
+                            Dim path As String
+                            fname = System.IO.Path.GetFileName(strBuf)
+                            fdir = System.IO.Path.GetDirectoryName(FileName)
+                            path = System.IO.Path.Combine(fdir, fname)
 
-                                If System.IO.File.Exists(path) Then
-                                    txtFileName1.Text = path
-                                    tbFileNameA.Text = System.IO.Path.GetFileNameWithoutExtension(path)
+                            If System.IO.File.Exists(path) Then
+                                txtFileName1.Text = path
+                                tbFileNameA.Text = System.IO.Path.GetFileNameWithoutExtension(path)
+                            Else
+                                Common.ShowMsgBox(Language.Msg_M0030(intLang), intLang)
+                                Dim ldialog As New OpenFileDialog
+                                ldialog.InitialDirectory = fdir
+                                ldialog.Filter = Language.Main_ReLoad_Filter(intLang)
+                                ldialog.FilterIndex = 2
+                                ldialog.Title = Language.Main_ReLoad_Title(intLang)
+                                ldialog.RestoreDirectory = True
+                                If ldialog.ShowDialog = DialogResult.OK Then
+                                    txtFileName1.Text = ldialog.FileName
+                                    tbFileNameA.Text = System.IO.Path.GetFileNameWithoutExtension(ldialog.FileName)
                                 Else
-                                    Common.ShowMsgBox(Language.Msg_M0030(intLang), intLang)
-                                    Dim ldialog As New OpenFileDialog
-                                    ldialog.InitialDirectory = fdir
-                                    ldialog.Filter = Language.Main_ReLoad_Filter(intLang)
-                                    ldialog.FilterIndex = 2
-                                    ldialog.Title = Language.Main_ReLoad_Title(intLang)
-                                    ldialog.RestoreDirectory = True
-                                    If ldialog.ShowDialog = DialogResult.OK Then
-                                        txtFileName1.Text = ldialog.FileName
-                                        tbFileNameA.Text = System.IO.Path.GetFileNameWithoutExtension(ldialog.FileName)
-                                    Else
-                                        txtFileName1.Text = ""
-                                        tbFileNameA.Text = ""
-                                    End If
+                                    txtFileName1.Text = ""
+                                    tbFileNameA.Text = ""
                                 End If
                             End If
-
                         End If
 
-                        StartVideo1()
-                    ElseIf count = 1 Then
-                        txPointA0.Text = strBuf
-                    ElseIf count = 2 Then
-                        txPointA1.Text = strBuf
-                    ElseIf count = 3 Then
-                        txPointA2.Text = strBuf
-                    ElseIf count = 4 Then
-                        txPointA3.Text = strBuf
-                    ElseIf count = 5 Then
-                        txPointA4.Text = strBuf
-                    ElseIf count = 6 Then
-                        txPointA5.Text = strBuf
-                    ElseIf count = 7 Then
-                        txPointA6.Text = strBuf
-                    ElseIf count = 8 Then
-                        txPointA7.Text = strBuf
-                    ElseIf count = 9 Then
-                        txPointA8.Text = strBuf
-                    ElseIf count = 10 Then
-                        txPointA9.Text = strBuf
-                    ElseIf count = 11 Then
-                        txPointA10.Text = strBuf
-                    ElseIf count = 12 Then
-                        txPointA11.Text = strBuf
-                    ElseIf count = 13 Then
-                        txPointA12.Text = strBuf
-                    ElseIf count = 14 Then
-                        txPointA13.Text = strBuf
-                    ElseIf count = 15 Then
-                        txPointA14.Text = strBuf
-                    ElseIf count = 16 Then
-                        txPointA15.Text = strBuf
-                    ElseIf count = 17 Then
-                        txPointA16.Text = strBuf
-                    ElseIf count = 18 Then
-                        txPointA17.Text = strBuf
-                    ElseIf count = 19 Then
-                        txPointA18.Text = strBuf
-                    ElseIf count = 20 Then
-                        cbRomenA.Text = strBuf
-                    ElseIf count = 21 Then
-                        tbOndoA.Text = strBuf
-                    ElseIf count = 22 Then
-                        tbJuniA.Text = strBuf
-                    ElseIf count = 23 Then
-                        tbFrontA.Text = strBuf
-                    ElseIf count = 24 Then
-                        tbRearA.Text = strBuf
-                    ElseIf count = 25 Then
-                        ' Restores the line breaks encoded as "<|>" when the memo was saved.
-                        tbMemoA.Text = strBuf.Replace("<|>", vbCrLf)
-                    ElseIf count = 26 Then
-                        tbNoA.Text = strBuf
-                    ElseIf count = 27 Then
-                        tbNameA.Text = strBuf
-                    ElseIf count = 28 Then
-                        tbHonsuA.Text = strBuf
-                    ElseIf count = 29 Then
-                        tbResultA.Text = strBuf
-                    ElseIf count = 30 Then
-                        cbSwimTypeA.Text = strBuf
-                    ElseIf count = 31 Then
-                        cbSwimDistanceA.Text = strBuf
-                    ElseIf count = 32 Then
-                        cbSwimPoolA.Text = strBuf
                     End If
-                    count += 1
-                End While
 
-                FileClose(fileNumer)
-                UpdateTime()
-                ' Blocks the UI thread for 500 ms between UpdateTime and seeking to the first
-                ' point.
-                System.Threading.Thread.Sleep(500)
-
-                ' Seeks only when both the first point and a video path are present. With no
-                ' video, the points load but the position and sector stay unset.
-                If Not txPointA0.Text = "" And Not txtFileName1.Text = "" Then
-                    SetPositionA(txPointA0.Text)
-                    cbSectorA.SelectedIndex = 0
+                    StartVideo1()
+                ElseIf count = 1 Then
+                    txPointA0.Text = strBuf
+                ElseIf count = 2 Then
+                    txPointA1.Text = strBuf
+                ElseIf count = 3 Then
+                    txPointA2.Text = strBuf
+                ElseIf count = 4 Then
+                    txPointA3.Text = strBuf
+                ElseIf count = 5 Then
+                    txPointA4.Text = strBuf
+                ElseIf count = 6 Then
+                    txPointA5.Text = strBuf
+                ElseIf count = 7 Then
+                    txPointA6.Text = strBuf
+                ElseIf count = 8 Then
+                    txPointA7.Text = strBuf
+                ElseIf count = 9 Then
+                    txPointA8.Text = strBuf
+                ElseIf count = 10 Then
+                    txPointA9.Text = strBuf
+                ElseIf count = 11 Then
+                    txPointA10.Text = strBuf
+                ElseIf count = 12 Then
+                    txPointA11.Text = strBuf
+                ElseIf count = 13 Then
+                    txPointA12.Text = strBuf
+                ElseIf count = 14 Then
+                    txPointA13.Text = strBuf
+                ElseIf count = 15 Then
+                    txPointA14.Text = strBuf
+                ElseIf count = 16 Then
+                    txPointA15.Text = strBuf
+                ElseIf count = 17 Then
+                    txPointA16.Text = strBuf
+                ElseIf count = 18 Then
+                    txPointA17.Text = strBuf
+                ElseIf count = 19 Then
+                    txPointA18.Text = strBuf
+                ElseIf count = 20 Then
+                    cbRomenA.Text = strBuf
+                ElseIf count = 21 Then
+                    tbOndoA.Text = strBuf
+                ElseIf count = 22 Then
+                    tbJuniA.Text = strBuf
+                ElseIf count = 23 Then
+                    tbFrontA.Text = strBuf
+                ElseIf count = 24 Then
+                    tbRearA.Text = strBuf
+                ElseIf count = 25 Then
+                    ' Restores the line breaks encoded as "<|>" when the memo was saved.
+                    tbMemoA.Text = strBuf.Replace("<|>", vbCrLf)
+                ElseIf count = 26 Then
+                    tbNoA.Text = strBuf
+                ElseIf count = 27 Then
+                    tbNameA.Text = strBuf
+                ElseIf count = 28 Then
+                    tbHonsuA.Text = strBuf
+                ElseIf count = 29 Then
+                    tbResultA.Text = strBuf
+                ElseIf count = 30 Then
+                    cbSwimTypeA.Text = strBuf
+                ElseIf count = 31 Then
+                    cbSwimDistanceA.Text = strBuf
+                ElseIf count = 32 Then
+                    cbSwimPoolA.Text = strBuf
                 End If
+                count += 1
+            End While
 
+            FileClose(fileNumer)
+            UpdateTime()
+            ' Blocks the UI thread for 500 ms between UpdateTime and seeking to the first
+            ' point.
+            System.Threading.Thread.Sleep(500)
+
+            ' Seeks only when both the first point and a video path are present. With no
+            ' video, the points load but the position and sector stay unset.
+            If Not txPointA0.Text = "" And Not txtFileName1.Text = "" Then
+                SetPositionA(txPointA0.Text)
+                cbSectorA.SelectedIndex = 0
             End If
+
 
         Catch ex As Exception
             ' A read error or an error while starting the video ends here. Fields already filled
@@ -318,155 +323,160 @@ Partial Public Class FormMain
     ''' Same sequence as btLoad_Click, applied to side B, txtFileName2 and StartVideo2.
     ''' </summary>
     Private Sub btLoadB_Click(sender As System.Object, e As System.EventArgs) Handles btLoadB.Click
+        Dim dialog As New OpenFileDialog
+        Dim folderPath As String = System.IO.Path.Combine(Common.GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"))
+        dialog.InitialDirectory = folderPath
+        dialog.Filter = Language.Main_Load_Filter(intLang)
+        dialog.FilterIndex = 2
+        dialog.Title = Language.Main_Load_Title(intLang)
+        dialog.RestoreDirectory = True
+        If dialog.ShowDialog = DialogResult.OK Then LoadCveB(dialog.FileName)
+    End Sub
+
+    ''' <summary>
+    ''' Loads side B from the .cve file FileName: the load button and the time table call it.
+    ''' </summary>
+    Public Sub LoadCveB(ByVal FileName As String)
         SuspendLayout()
 
         Try
             Dim fileNumer As Integer
-            Dim dialog As New OpenFileDialog
-            Dim folderPath As String = System.IO.Path.Combine(Common.GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"))
-            dialog.InitialDirectory = folderPath
-            dialog.Filter = Language.Main_Load_Filter(intLang)
-            dialog.FilterIndex = 2
-            dialog.Title = Language.Main_Load_Title(intLang)
-            dialog.RestoreDirectory = True
-            If dialog.ShowDialog = DialogResult.OK Then
-                'Cve以外の拡張子はスキップ
-                If Not System.IO.Path.GetExtension(dialog.FileName) = ".cve" Then
-                    ResumeLayout()
-                    Return
-                End If
+            'Cve以外の拡張子はスキップ
+            If Not System.IO.Path.GetExtension(FileName) = ".cve" Then
+                ResumeLayout()
+                Return
+            End If
 
-                Clear_B()
+            Clear_B()
 
-                tbCVEFileNameB.Text = dialog.FileName
-                fileNumer = FreeFile()
-                FileOpen(fileNumer, dialog.FileName, OpenMode.Input)
-                Dim count As Integer = 0
-                Dim strBuf As String
-                While (Not EOF(fileNumer))
-                    strBuf = LineInput(fileNumer)
-                    If count = 0 Then
-                        If strBuf = "" Then
-                            txtFileName2.Text = ""
-                            tbFileNameB.Text = ""
+            tbCVEFileNameB.Text = FileName
+            fileNumer = FreeFile()
+            FileOpen(fileNumer, FileName, OpenMode.Input)
+            Dim count As Integer = 0
+            Dim strBuf As String
+            While (Not EOF(fileNumer))
+                strBuf = LineInput(fileNumer)
+                If count = 0 Then
+                    If strBuf = "" Then
+                        txtFileName2.Text = ""
+                        tbFileNameB.Text = ""
+                    Else
+                        ' Same three-step path lookup as side A: stored path, then the .cve
+                        ' file's folder, then ask the user.
+                        If System.IO.File.Exists(strBuf) Then
+                            txtFileName2.Text = strBuf
+                            tbFileNameB.Text = System.IO.Path.GetFileNameWithoutExtension(strBuf)
                         Else
-                            ' Same three-step path lookup as side A: stored path, then the .cve
-                            ' file's folder, then ask the user.
-                            If System.IO.File.Exists(strBuf) Then
-                                txtFileName2.Text = strBuf
-                                tbFileNameB.Text = System.IO.Path.GetFileNameWithoutExtension(strBuf)
+                            Dim fname As String
+                            Dim fdir As String
+                            Dim path As String
+                            fname = System.IO.Path.GetFileName(strBuf)
+                            fdir = System.IO.Path.GetDirectoryName(FileName)
+                            path = System.IO.Path.Combine(fdir, fname)
+
+                            If System.IO.File.Exists(path) Then
+                                txtFileName2.Text = path
+                                tbFileNameB.Text = System.IO.Path.GetFileNameWithoutExtension(path)
+
                             Else
-                                Dim fname As String
-                                Dim fdir As String
-                                Dim path As String
-                                fname = System.IO.Path.GetFileName(strBuf)
-                                fdir = System.IO.Path.GetDirectoryName(dialog.FileName)
-                                path = System.IO.Path.Combine(fdir, fname)
-
-                                If System.IO.File.Exists(path) Then
-                                    txtFileName2.Text = path
-                                    tbFileNameB.Text = System.IO.Path.GetFileNameWithoutExtension(path)
-
+                                Common.ShowMsgBox(Language.Msg_M0030(intLang), intLang)
+                                Dim ldialog As New OpenFileDialog
+                                ldialog.InitialDirectory = fdir
+                                ldialog.Filter = Language.Main_ReLoad_Filter(intLang)
+                                ldialog.FilterIndex = 2
+                                ldialog.Title = Language.Main_ReLoad_Title(intLang)
+                                ldialog.RestoreDirectory = True
+                                If ldialog.ShowDialog = DialogResult.OK Then
+                                    txtFileName2.Text = ldialog.FileName
+                                    tbFileNameB.Text = System.IO.Path.GetFileNameWithoutExtension(ldialog.FileName)
                                 Else
-                                    Common.ShowMsgBox(Language.Msg_M0030(intLang), intLang)
-                                    Dim ldialog As New OpenFileDialog
-                                    ldialog.InitialDirectory = fdir
-                                    ldialog.Filter = Language.Main_ReLoad_Filter(intLang)
-                                    ldialog.FilterIndex = 2
-                                    ldialog.Title = Language.Main_ReLoad_Title(intLang)
-                                    ldialog.RestoreDirectory = True
-                                    If ldialog.ShowDialog = DialogResult.OK Then
-                                        txtFileName2.Text = ldialog.FileName
-                                        tbFileNameB.Text = System.IO.Path.GetFileNameWithoutExtension(ldialog.FileName)
-                                    Else
-                                        txtFileName2.Text = ""
-                                        tbFileNameB.Text = ""
-                                    End If
+                                    txtFileName2.Text = ""
+                                    tbFileNameB.Text = ""
                                 End If
                             End If
-
                         End If
 
-                        StartVideo2()
-                    ElseIf count = 1 Then
-                        txPointB0.Text = strBuf
-                    ElseIf count = 2 Then
-                        txPointB1.Text = strBuf
-                    ElseIf count = 3 Then
-                        txPointB2.Text = strBuf
-                    ElseIf count = 4 Then
-                        txPointB3.Text = strBuf
-                    ElseIf count = 5 Then
-                        txPointB4.Text = strBuf
-                    ElseIf count = 6 Then
-                        txPointB5.Text = strBuf
-                    ElseIf count = 7 Then
-                        txPointB6.Text = strBuf
-                    ElseIf count = 8 Then
-                        txPointB7.Text = strBuf
-                    ElseIf count = 9 Then
-                        txPointB8.Text = strBuf
-                    ElseIf count = 10 Then
-                        txPointB9.Text = strBuf
-                    ElseIf count = 11 Then
-                        txPointB10.Text = strBuf
-                    ElseIf count = 12 Then
-                        txPointB11.Text = strBuf
-                    ElseIf count = 13 Then
-                        txPointB12.Text = strBuf
-                    ElseIf count = 14 Then
-                        txPointB13.Text = strBuf
-                    ElseIf count = 15 Then
-                        txPointB14.Text = strBuf
-                    ElseIf count = 16 Then
-                        txPointB15.Text = strBuf
-                    ElseIf count = 17 Then
-                        txPointB16.Text = strBuf
-                    ElseIf count = 18 Then
-                        txPointB17.Text = strBuf
-                    ElseIf count = 19 Then
-                        txPointB18.Text = strBuf
-                    ElseIf count = 20 Then
-                        cbRomenB.Text = strBuf
-                    ElseIf count = 21 Then
-                        tbOndoB.Text = strBuf
-                    ElseIf count = 22 Then
-                        tbJuniB.Text = strBuf
-                    ElseIf count = 23 Then
-                        tbFrontB.Text = strBuf
-                    ElseIf count = 24 Then
-                        tbRearB.Text = strBuf
-                    ElseIf count = 25 Then
-                        tbMemoB.Text = strBuf.Replace("<|>", vbCrLf)
-                    ElseIf count = 26 Then
-                        tbNoB.Text = strBuf
-                    ElseIf count = 27 Then
-                        tbNameB.Text = strBuf
-                    ElseIf count = 28 Then
-                        tbHonsuB.Text = strBuf
-                    ElseIf count = 29 Then
-                        tbResultB.Text = strBuf
-                    ElseIf count = 30 Then
-                        cbSwimTypeB.Text = strBuf
-                    ElseIf count = 31 Then
-                        cbSwimDistanceB.Text = strBuf
-                    ElseIf count = 32 Then
-                        cbSwimPoolB.Text = strBuf
                     End If
-                    count += 1
-                End While
 
-                FileClose(fileNumer)
-                UpdateTime()
-                System.Threading.Thread.Sleep(500)
-
-                ' Seeks only when side B has both a first point and a video.
-                If Not txPointB0.Text = "" And Not txtFileName2.Text = "" Then
-                    SetPositionB(txPointB0.Text)
-                    cbSectorB.SelectedIndex = 0
+                    StartVideo2()
+                ElseIf count = 1 Then
+                    txPointB0.Text = strBuf
+                ElseIf count = 2 Then
+                    txPointB1.Text = strBuf
+                ElseIf count = 3 Then
+                    txPointB2.Text = strBuf
+                ElseIf count = 4 Then
+                    txPointB3.Text = strBuf
+                ElseIf count = 5 Then
+                    txPointB4.Text = strBuf
+                ElseIf count = 6 Then
+                    txPointB5.Text = strBuf
+                ElseIf count = 7 Then
+                    txPointB6.Text = strBuf
+                ElseIf count = 8 Then
+                    txPointB7.Text = strBuf
+                ElseIf count = 9 Then
+                    txPointB8.Text = strBuf
+                ElseIf count = 10 Then
+                    txPointB9.Text = strBuf
+                ElseIf count = 11 Then
+                    txPointB10.Text = strBuf
+                ElseIf count = 12 Then
+                    txPointB11.Text = strBuf
+                ElseIf count = 13 Then
+                    txPointB12.Text = strBuf
+                ElseIf count = 14 Then
+                    txPointB13.Text = strBuf
+                ElseIf count = 15 Then
+                    txPointB14.Text = strBuf
+                ElseIf count = 16 Then
+                    txPointB15.Text = strBuf
+                ElseIf count = 17 Then
+                    txPointB16.Text = strBuf
+                ElseIf count = 18 Then
+                    txPointB17.Text = strBuf
+                ElseIf count = 19 Then
+                    txPointB18.Text = strBuf
+                ElseIf count = 20 Then
+                    cbRomenB.Text = strBuf
+                ElseIf count = 21 Then
+                    tbOndoB.Text = strBuf
+                ElseIf count = 22 Then
+                    tbJuniB.Text = strBuf
+                ElseIf count = 23 Then
+                    tbFrontB.Text = strBuf
+                ElseIf count = 24 Then
+                    tbRearB.Text = strBuf
+                ElseIf count = 25 Then
+                    tbMemoB.Text = strBuf.Replace("<|>", vbCrLf)
+                ElseIf count = 26 Then
+                    tbNoB.Text = strBuf
+                ElseIf count = 27 Then
+                    tbNameB.Text = strBuf
+                ElseIf count = 28 Then
+                    tbHonsuB.Text = strBuf
+                ElseIf count = 29 Then
+                    tbResultB.Text = strBuf
+                ElseIf count = 30 Then
+                    cbSwimTypeB.Text = strBuf
+                ElseIf count = 31 Then
+                    cbSwimDistanceB.Text = strBuf
+                ElseIf count = 32 Then
+                    cbSwimPoolB.Text = strBuf
                 End If
+                count += 1
+            End While
 
+            FileClose(fileNumer)
+            UpdateTime()
+            System.Threading.Thread.Sleep(500)
+
+            ' Seeks only when side B has both a first point and a video.
+            If Not txPointB0.Text = "" And Not txtFileName2.Text = "" Then
+                SetPositionB(txPointB0.Text)
+                cbSectorB.SelectedIndex = 0
             End If
+
 
         Catch ex As Exception
             Common.ShowMsgBox(Language.Msg_M0040(intLang), intLang)

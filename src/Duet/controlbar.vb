@@ -16,6 +16,10 @@ Public Class ControlBar
     Private dblDuration As Double   '総合時間
 
     Private intMode As Integer      '表示タイプ(1=Left  2=Right)
+
+    Public Enum ModeEnum
+        Search
+    End Enum
 #End Region
 
 #Region " Property "
