@@ -50,9 +50,27 @@ Public NotInheritable Class UI
         Main.Invoke(action)
     End Sub
 
+    '''<summary>Starts a step on the program's thread without waiting, for a window that stays open while the test works in it.</summary>
+    Public Shared Sub Begin(ByVal action As Action)
+        Main.BeginInvoke(action)
+    End Sub
+
     Public Shared Function Run(Of T)(ByVal func As Func(Of T)) As T
         Return CType(Main.Invoke(func), T)
     End Function
+
+    ''' <summary>Drops the answers and closes the dialogs that an earlier test left.</summary>
+    Public Shared Sub Clean()
+        SyncLock queAnswers
+            queAnswers.Clear()
+        End SyncLock
+        Run(Sub()
+                For Each objForm As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal And f.Visible).ToList()
+                    objForm.DialogResult = DialogResult.Cancel
+                Next
+            End Sub)
+        Wait(200)
+    End Sub
 
     ''' <summary>Queues the answer for the next modal window that opens.</summary>
     Public Shared Sub Answer(ByVal answer As Action(Of Form))
@@ -84,6 +102,8 @@ Public NotInheritable Class UI
             Dim objForm As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not setAnswered.Contains(f))
             If objForm Is Nothing Then Exit Sub
             setAnswered.Add(objForm)
+            ' A dialog that is shown again (a default instance) is a new window to answer.
+            AddHandler objForm.VisibleChanged, Sub() If Not objForm.Visible Then setAnswered.Remove(objForm)
             queAnswers.Dequeue()(objForm)
         End SyncLock
     End Sub

@@ -8,4 +8,4 @@ export MONO_IOMAP=all
 MONO_REGISTRY_PATH="$(mktemp -d)"
 export MONO_REGISTRY_PATH
 cd bin/Release/net48
-xvfb-run -a -s "-screen 0 1600x1000x24" mono "${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe" Tests.dll -noappdomain
+xvfb-run -a -s "-screen 0 1600x1000x24" mono xunit.console.exe Tests.dll -noappdomain "$@"

@@ -186,7 +186,8 @@ Partial Public Class FormMain
     End Sub
 
     Private Sub miSettingTimeSheet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miSettingTimeSheet.Click
-        FormTimeSheet.ShowDialog()
+        Dim objFormTimeSheet As New FormTimeSheet
+        objFormTimeSheet.ShowDialog()
     End Sub
 
     ' The width decides the layout; SetFormControl then keeps 16:9 and fits the height.

@@ -1,0 +1,87 @@
+''' <summary>
+''' Capture Video (File menu): clips added to the work folder, their thumbnails, and their capture
+''' into the day folder as AVI files by the converter modules.
+''' </summary>
+Public Class CaptureTests
+
+    Public Sub New()
+        UI.Clean()
+    End Sub
+    Private objCapture As FormSelectVideo
+
+    ''' <summary>Opens Capture Video and waits until its list of clips is ready.</summary>
+    Private Sub OpenCapture()
+        objCapture = Nothing
+        UI.Answer(Sub(f) objCapture = CType(f, FormSelectVideo))
+        UI.Begin(Sub() UI.Main.miFileMTS.PerformClick())
+        WaitUntil(Function() objCapture IsNot Nothing AndAlso objCapture.btFileAdd.Enabled)
+    End Sub
+
+    Private Sub AddClip(ByVal name As String)
+        UI.AnswerFile(MakeClip(Path.Combine(UI.WorkDir, "source", name), 2))
+        UI.Run(Sub() objCapture.btFileAdd.PerformClick())
+        WaitUntil(Function() objCapture.btFileAdd.Enabled)
+    End Sub
+
+    Private Function Find(ByVal name As String) As Control
+        Return UI.Run(Function() objCapture.pnVideoList.Controls.Find(name, False).FirstOrDefault())
+    End Function
+
+    <Fact>
+    Public Sub CaptureOneClipUnderANewNameThenPlayIt()
+        OpenCapture()
+        AddClip("race.mp4")
+        Assert.True(File.Exists(Path.Combine(UI.WorkDir, "race.mp4")))
+        Assert.True(File.Exists(Path.Combine(UI.WorkDir, "_ThumbTemp", "race.mp4.jpeg")))
+        Assert.NotNull(UI.Run(Function() CType(Find("pbrace.mp4"), PictureBox).Image))
+
+        ' A name with a character that a file name cannot hold is refused.
+        Dim message As String = ""
+        UI.Answer(Sub(f)
+                      message = MessageText(f)
+                      f.DialogResult = DialogResult.OK
+                  End Sub)
+        UI.Run(Sub() Find("tbrace.mp4").Text = "heat/1")
+        Assert.Equal(Language.Msg_M0140(1), message)
+        Assert.Equal("", UI.Run(Function() Find("tbrace.mp4").Text))
+
+        UI.Run(Sub() Find("tbrace.mp4").Text = "heat1")
+        UI.Answer(DialogResult.Yes)
+        UI.Run(Sub() CType(Find("caprace.mp4"), Button).PerformClick())
+        WaitUntil(Function() objCapture.IsDisposed)
+        Assert.True(File.Exists(Path.Combine(DayDir, "heat1.avi")))
+        Assert.True(File.Exists(Path.Combine(DayDir, "_ThumbNail", "heat1.jpg")))
+        Assert.True(File.Exists(Path.Combine(UI.WorkDir, "_BackupVideo", "race.mp4")))
+        Assert.False(File.Exists(Path.Combine(UI.WorkDir, "race.mp4")))
+
+        PickVideo("A", "heat1")
+        Assert.Equal("heat1", BoxText("tbFileNameA"))
+        Assert.Equal(2.0, UI.Run(Function() UI.Main.ControlBarA.Duration), 3)
+        UI.Run(Sub() UI.Main.btPlayA.PerformClick())
+        Threading.Thread.Sleep(300)
+        UI.Run(Sub() UI.Main.btPlayA.PerformClick())
+        Assert.True(Position("A") > 0)
+    End Sub
+
+    <Fact>
+    Public Sub CaptureAllAfterDeletingOneClip()
+        OpenCapture()
+        AddClip("lap1.mts")
+        AddClip("lap2.mov")
+        AddClip("spare.mpg")
+
+        UI.Answer(DialogResult.No)
+        UI.Run(Sub() CType(Find("spare.mpg"), Button).PerformClick())
+        Assert.True(File.Exists(Path.Combine(UI.WorkDir, "spare.mpg")))
+        UI.Answer(DialogResult.Yes)
+        UI.Run(Sub() CType(Find("spare.mpg"), Button).PerformClick())
+        WaitUntil(Function() objCapture.btFileAdd.Enabled)
+        Assert.False(File.Exists(Path.Combine(UI.WorkDir, "spare.mpg")))
+        Assert.Null(Find("pbspare.mpg"))
+
+        UI.Run(Sub() objCapture.btConvertAll.PerformClick())
+        WaitUntil(Function() objCapture.IsDisposed)
+        Assert.True(File.Exists(Path.Combine(DayDir, "lap1.mts.avi")))
+        Assert.True(File.Exists(Path.Combine(DayDir, "lap2.mov.avi")))
+    End Sub
+End Class
