@@ -11,10 +11,9 @@ Public Class CaptureTests
 
     ''' <summary>Opens Capture Video and waits until its list of clips is ready.</summary>
     Private Sub OpenCapture()
-        objCapture = Nothing
-        UI.Answer(Sub(f) objCapture = CType(f, FormSelectVideo))
-        UI.Begin(Sub() UI.Main.miFileMTS.PerformClick())
-        WaitUntil(Function() objCapture IsNot Nothing AndAlso objCapture.btFileAdd.Enabled)
+        UI.Run(Sub() UI.Main.miFileMTS.PerformClick())
+        objCapture = UI.Run(Function() Application.OpenForms.OfType(Of FormSelectVideo)().Last())
+        WaitUntil(Function() objCapture.btFileAdd.Enabled)
     End Sub
 
     Private Sub AddClip(ByVal name As String)

@@ -174,7 +174,7 @@ Partial Public Class FormMain
 #Region "MainMenu"
 
     Private Sub miFileMTS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFileMTS.Click
-        FormSelectVideo.ShowDialog()
+        FormSelectVideo.Show()
     End Sub
 
     Private Sub miFileEnd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles miFileEnd.Click

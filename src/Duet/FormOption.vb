@@ -38,7 +38,7 @@ Public Class FormOption
         txFolderMain.Text = GetRegistry("MAIN_DIRECTORY")
         ' Same fallback as in btSetting_Click, so an empty setting and a first save both point at
         ' the Desktop "_DUET" folder.
-        If txFolderMain.Text = "" Then txFolderMain.Text = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\_DUET"
+        If txFolderMain.Text = "" Then txFolderMain.Text = IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "_DUET")
 
         If GetRegistry("VIDEO_ASPECT") = "1" Then rbDisplay43.Checked = True Else rbDisplay169.Checked = True
         ' Both aspect variants are matched, so the quality level survives an aspect change. Any
@@ -110,7 +110,7 @@ Public Class FormOption
     Private Sub btSetting_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSetting.Click
 
         '-- 作業フォルダ
-        If txFolderMain.Text = "" Then txFolderMain.Text = System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop) + "\_DUET"
+        If txFolderMain.Text = "" Then txFolderMain.Text = IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "_DUET")
         SetRegistry("MAIN_DIRECTORY", txFolderMain.Text)
 
         '-- アスペクト比
