@@ -8,4 +8,4 @@ export MONO_IOMAP=all
 MONO_REGISTRY_PATH="$(mktemp -d)"
 export MONO_REGISTRY_PATH
 cd bin/Release/net48
-xvfb-run -a -s "-screen 0 1600x1000x24" mono xunit.console.exe Tests.dll -noappdomain "$@"
+timeout 1800 xvfb-run -a -s "-screen 0 1600x1000x24" mono xunit.console.exe Tests.dll -noappdomain "$@"
