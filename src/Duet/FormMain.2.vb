@@ -150,22 +150,23 @@ Partial Public Class FormMain
         If strMain = "" OrElse Not IO.Directory.Exists(strMain) Then Exit Sub
 
         Dim dtDay As DateTime
-        Dim strDays As New List(Of String)
+        Dim lstTitles As New List(Of KeyValuePair(Of String, String))
         For Each strDir As String In IO.Directory.GetDirectories(strMain)
             Dim strFile As String = IO.Path.Combine(strDir, Constant.EVENT_TITLE_FILENAME)
-            If DateTime.TryParseExact(IO.Path.GetFileName(strDir), "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, dtDay) _
-                AndAlso IO.File.Exists(strFile) AndAlso IO.File.ReadAllText(strFile) <> "" Then strDays.Add(IO.Path.GetFileName(strDir))
+            If DateTime.TryParseExact(IO.Path.GetFileName(strDir), "yyyyMMdd", Nothing, Globalization.DateTimeStyles.None, dtDay) AndAlso IO.File.Exists(strFile) Then
+                Dim strTitle As String = IO.File.ReadAllText(strFile)
+                If strTitle <> "" Then lstTitles.Add(New KeyValuePair(Of String, String)(IO.Path.GetFileName(strDir), strTitle))
+            End If
         Next
-        strDays.Sort()
-        strDays.Reverse()
+        ' 新しい日付から
+        lstTitles.Sort(Function(x, y) y.Key.CompareTo(x.Key))
 
-        For Each strDay As String In strDays
+        For Each kvTitle As KeyValuePair(Of String, String) In lstTitles
             If cbEventTitle.Items.Count = 10 Then
                 cbEventTitle.Items.Add(New Constant.ComboItem(Language.Main_EventCombo_Over(intLang), ""))
                 Exit For
             End If
-            Dim strTitle As String = IO.File.ReadAllText(IO.Path.Combine(strMain, strDay, Constant.EVENT_TITLE_FILENAME))
-            cbEventTitle.Items.Add(New Constant.ComboItem(DateTime.ParseExact(strDay, "yyyyMMdd", Nothing).ToString("yyyy/MM/dd") & " " & strTitle, strDay))
+            cbEventTitle.Items.Add(New Constant.ComboItem(DateTime.ParseExact(kvTitle.Key, "yyyyMMdd", Nothing).ToString("yyyy/MM/dd") & " " & kvTitle.Value, kvTitle.Key))
         Next
     End Sub
 
