@@ -63,6 +63,27 @@ Public Class CaptureTests
     End Sub
 
     <Fact>
+    Public Sub CancelOnTheWaitDialogStopsTheCapture()
+        OpenCapture()
+        UI.AnswerFile(MakeClip(Path.Combine(UI.WorkDir, "source", "long.mp4"), 60))
+        UI.Run(Sub() objCapture.btFileAdd.PerformClick())
+        WaitUntil(Function() objCapture.btFileAdd.Enabled)
+
+        UI.Answer(DialogResult.Yes)
+        ' Cancel is pressed after the answering tick, so that the tick can answer its question.
+        UI.Answer(Sub(f) f.BeginInvoke(Sub() CType(f, FormWaitDialog).btCancel.PerformClick()))
+        UI.Answer(DialogResult.Yes)
+        UI.Run(Sub() CType(Find("caplong.mp4"), Button).PerformClick())
+        WaitUntil(Function() objCapture.IsDisposed)
+        Threading.Thread.Sleep(1000)
+        ' No ffmpeg of this capture runs (an ended one that nobody has reaped yet has an empty command line).
+        Assert.Empty(Process.GetProcessesByName("ffmpeg").Where(Function(p) File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains(UI.WorkDir)))
+        Assert.False(File.Exists(Path.Combine(DayDir, "long.mp4.avi")))
+        Assert.True(File.Exists(Path.Combine(UI.WorkDir, "long.mp4")))
+        File.Delete(Path.Combine(UI.WorkDir, "long.mp4"))
+    End Sub
+
+    <Fact>
     Public Sub CaptureAllAfterDeletingOneClip()
         OpenCapture()
         AddClip("lap1.mts")

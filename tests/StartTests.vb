@@ -156,6 +156,18 @@ Public Class StartTests
             UI.Run(Sub() UI.Main.cbEventTitle.SelectedIndex = 1)
             Assert.Equal(today.AddDays(-3), UI.Run(Function() UI.Main.dtpFolderDate.Value.Date))
             Assert.Equal("Spring Cup", BoxText("txEventTitle"))
+
+            ' Leaving the title box for the list rebuilds it; the entry picked before is not picked again.
+            UI.Run(Sub()
+                       UI.Main.dtpFolderDate.Value = today.AddDays(-1)
+                       UI.Main.txEventTitle.Text = "Sunday Cup"
+                       Raise(UI.Main.txEventTitle, "Leave", EventArgs.Empty)
+                       UI.Main.cbEventTitle.DroppedDown = True
+                   End Sub)
+            UI.Wait(300)
+            UI.Run(Sub() UI.Main.cbEventTitle.DroppedDown = False)
+            Assert.Equal(today.AddDays(-1), UI.Run(Function() UI.Main.dtpFolderDate.Value.Date))
+            Assert.Equal("Sunday Cup", BoxText("txEventTitle"))
         Finally
             UI.Run(Sub() UI.Main.dtpFolderDate.Value = today)
         End Try

@@ -73,6 +73,25 @@ Public Class TimeSheetTests
     End Sub
 
     <Fact>
+    Public Sub LoadSkipsOtherFilesAndReportsOneThatCannotBeRead()
+        Dim cvt As String = Path.Combine(DayDir, "wrong.cvt")
+        File.WriteAllLines(cvt, {strFiles(0), Path.Combine(DayDir, "gone.cve"), cvt, Path.Combine(DayDir, "clipBob.avi"), strFiles(2)})
+        Dim seen As String = ""
+        UI.AnswerFile(cvt)
+        UI.Answer(Sub(f)
+                      seen = MessageText(f)
+                      f.DialogResult = DialogResult.OK
+                  End Sub)
+        UI.Run(Sub() objSheet.btLoad.PerformClick())
+        Assert.Equal(Language.Msg_M0040(1), seen)
+        Assert.Equal({"Ann 2.000 3.000", "Cid 0.500 -1.000"}, Table())
+        UI.AnswerFile(strFiles(1))
+        UI.Run(Sub() objSheet.btLoad.PerformClick())
+        Assert.Empty(Table())
+        CloseSheet()
+    End Sub
+
+    <Fact>
     Public Sub ToDuetLoadsTheBasePlayerIntoAAndTheSelectedRunIntoB()
         ClickNew()
         UI.Run(Sub() objSheet.dgvTime.CurrentCell = objSheet.dgvTime.Rows(2).Cells(0))

@@ -27,6 +27,7 @@ Public NotInheritable Class UI
         Common.SetRegistry("VERSION", Constant.VERSION)
         Common.SetRegistry("LANGUAGE", "E")
         Common.SetRegistry("FORM_SIZE_WIDTH", "1280")
+        Common.SetRegistry("VIDEO_QUALITY", "1280x720")
         Dim objThread As New Thread(
             Sub()
                 Dim objTimer As New System.Windows.Forms.Timer With {.Interval = 100, .Enabled = True}

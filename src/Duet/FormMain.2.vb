@@ -146,6 +146,7 @@ Partial Public Class FormMain
     ''' </summary>
     Private Sub SetComboEventTitle()
         cbEventTitle.Items.Clear()
+        cbEventTitle.Text = ""
         Dim strMain As String = GetRegistry("MAIN_DIRECTORY")
         If strMain = "" OrElse Not IO.Directory.Exists(strMain) Then Exit Sub
 

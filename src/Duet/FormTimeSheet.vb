@@ -73,33 +73,45 @@ Public Class FormTimeSheet
     ''' <summary>
     ''' Reads each .cve file: No, Name and try (lines 26 to 28) and the sector times from the split
     ''' points (lines 1 to 19), each measured from the nearest earlier marked point as UpdateTime does.
+    ''' Other files are skipped; a file that cannot be read gives M0040 and is left out of the table.
     ''' </summary>
     Private Sub SetFiles(ByVal Files As IEnumerable(Of String))
-        strFiles = New List(Of String)(Files)
+        strFiles = New List(Of String)
         strRows.Clear()
+        ' 選択を外して表を空にする (Items.Clear では選択の変更が起きない)
+        cbBasePlayer.SelectedIndex = -1
         cbBasePlayer.Items.Clear()
 
-        For Each strFile As String In strFiles
-            Dim strLines As New List(Of String)(File.ReadAllLines(strFile))
-            While strLines.Count < 33
-                strLines.Add("")
-            End While
+        For Each strFile As String In Files
+            'Cve以外の拡張子はスキップ
+            If Not Path.GetExtension(strFile) = ".cve" Then Continue For
             Dim strRow(20) As String
-            strRow(0) = strLines(26)
-            strRow(1) = strLines(27)
-            strRow(2) = strLines(28)
-            For i As Integer = 1 To 18
-                If strLines(i + 1) <> "" Then
-                    Dim strBase As String = "0.0"
-                    For j As Integer = i - 1 To 0 Step -1
-                        If strLines(j + 1) <> "" Then
-                            strBase = strLines(j + 1)
-                            Exit For
-                        End If
-                    Next
-                    strRow(i + 2) = Format(CDbl(strLines(i + 1)) - CDbl(strBase), "0.000")
-                End If
-            Next
+            Try
+                Dim strLines As New List(Of String)(File.ReadAllLines(strFile))
+                While strLines.Count < 33
+                    strLines.Add("")
+                End While
+                strRow(0) = strLines(26)
+                strRow(1) = strLines(27)
+                strRow(2) = strLines(28)
+                For i As Integer = 1 To 18
+                    If strLines(i + 1) <> "" Then
+                        Dim strBase As String = "0.0"
+                        For j As Integer = i - 1 To 0 Step -1
+                            If strLines(j + 1) <> "" Then
+                                strBase = strLines(j + 1)
+                                Exit For
+                            End If
+                        Next
+                        strRow(i + 2) = Format(CDbl(strLines(i + 1)) - CDbl(strBase), "0.000")
+                    End If
+                Next
+            Catch ex As Exception
+                ' 読めないファイルは表に入れない
+                Common.ShowMsgBox(Language.Msg_M0040(intLang), intLang)
+                Continue For
+            End Try
+            strFiles.Add(strFile)
             strRows.Add(strRow)
             cbBasePlayer.Items.Add(strRow(0) & " " & strRow(1) & " " & strRow(2))
         Next
