@@ -16,8 +16,8 @@ Public Class CaptureTests
         WaitUntil(Function() objCapture.btFileAdd.Enabled)
     End Sub
 
-    Private Sub AddClip(ByVal name As String)
-        UI.AnswerFile(MakeClip(Path.Combine(UI.WorkDir, "source", name), 2))
+    Private Sub AddClip(ByVal name As String, Optional ByVal seconds As Integer = 2)
+        UI.AnswerFile(MakeClip(Path.Combine(UI.WorkDir, "source", name), seconds))
         UI.Run(Sub() objCapture.btFileAdd.PerformClick())
         WaitUntil(Function() objCapture.btFileAdd.Enabled)
     End Sub
@@ -65,9 +65,7 @@ Public Class CaptureTests
     <Fact>
     Public Sub CancelOnTheWaitDialogStopsTheCapture()
         OpenCapture()
-        UI.AnswerFile(MakeClip(Path.Combine(UI.WorkDir, "source", "long.mp4"), 60))
-        UI.Run(Sub() objCapture.btFileAdd.PerformClick())
-        WaitUntil(Function() objCapture.btFileAdd.Enabled)
+        AddClip("long.mp4", 60)
 
         UI.Answer(DialogResult.Yes)
         ' Cancel is pressed after the answering tick, so that the tick can answer its question.
