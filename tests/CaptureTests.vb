@@ -34,6 +34,18 @@ Public Class CaptureTests
         Assert.True(File.Exists(Path.Combine(UI.WorkDir, "_ThumbTemp", "race.mp4.jpeg")))
         Assert.NotNull(UI.Run(Function() CType(Find("pbrace.mp4"), PictureBox).Image))
 
+        ' A clip that already lies in the work folder, added or dropped again, is not copied onto
+        ' itself: it keeps its contents and the list comes back.
+        Dim inWorkFolder As String = Path.Combine(UI.WorkDir, "race.mp4")
+        Dim length As Long = New FileInfo(inWorkFolder).Length
+        UI.AnswerFile(inWorkFolder)
+        UI.Run(Sub() objCapture.btFileAdd.PerformClick())
+        WaitUntil(Function() objCapture.btFileAdd.Enabled)
+        UI.Run(Sub() Raise(objCapture, "DragDrop", New DragEventArgs(New DataObject(DataFormats.FileDrop, {inWorkFolder}), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy)))
+        WaitUntil(Function() objCapture.btFileAdd.Enabled)
+        Assert.Equal(length, New FileInfo(inWorkFolder).Length)
+        Assert.True(UI.Run(Function() objCapture.pnVideoList.Visible And objCapture.btConvertAll.Enabled))
+
         ' A name with a character that a file name cannot hold is refused.
         Dim message As String = ""
         UI.Answer(Sub(f)
@@ -78,7 +90,19 @@ Public Class CaptureTests
         Assert.Empty(Process.GetProcessesByName("ffmpeg").Where(Function(p) File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains(UI.WorkDir)))
         Assert.False(File.Exists(Path.Combine(DayDir, "long.mp4.avi")))
         Assert.True(File.Exists(Path.Combine(UI.WorkDir, "long.mp4")))
+
+        ' Cancelling a capture of two clips ends both conversions at once; the window closes once,
+        ' and the end of the second one does not fail on the closed window.
+        OpenCapture()
+        AddClip("long2.mp4", 60)
+        UI.Answer(Sub(f) f.BeginInvoke(Sub() CType(f, FormWaitDialog).btCancel.PerformClick()))
+        UI.Answer(DialogResult.Yes)
+        UI.Run(Sub() objCapture.btConvertAll.PerformClick())
+        WaitUntil(Function() objCapture.IsDisposed)
+        Threading.Thread.Sleep(1000)
+        Assert.True(File.Exists(Path.Combine(UI.WorkDir, "long.mp4")) And File.Exists(Path.Combine(UI.WorkDir, "long2.mp4")))
         File.Delete(Path.Combine(UI.WorkDir, "long.mp4"))
+        File.Delete(Path.Combine(UI.WorkDir, "long2.mp4"))
     End Sub
 
     <Fact>

@@ -32,6 +32,7 @@ Public Class VideoTests
         Dim notVideo As String = Path.Combine(DayDir, "notvideo.avi")
         File.WriteAllText(notVideo, "not a video")
         UI.AnswerFile(notVideo)
+        UI.Answer(DialogResult.OK)
         UI.Run(Sub() UI.Main.btnSelectFile2.PerformClick())
         Assert.False(UI.Run(Function() UI.Main.ControlBarB.Enabled))
     End Sub
@@ -262,6 +263,12 @@ Public Class VideoTests
         UI.Run(Sub() Raise(UI.Main.ControlBarA.pbProgress, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 4, 0)))
         Dim bar As ControlBar = UI.Main.ControlBarA
         Assert.Equal(20.0 * 50 / UI.Run(Function() bar.pbBack.Right - bar.pbMark.Width / 2), Position("A"), 6)
+        ' So does a click on the bar's frame.
+        UI.Run(Sub() Raise(bar.pbWaku, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 25, 4, 0)))
+        Assert.Equal(20.0 * 25 / UI.Run(Function() bar.pbBack.Right - bar.pbMark.Width / 2), Position("A"), 6)
+        ' A bar with no length keeps its marker at the start.
+        UI.Run(Sub() bar.Duration = 0)
+        Assert.Equal(0, UI.Run(Function() bar.pbMark.Left))
 
         Mark("A", 1.0)
         UI.Answer(DialogResult.No)

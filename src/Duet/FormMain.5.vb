@@ -116,6 +116,7 @@ Partial Public Class FormMain
             ' Stops the old graph before its reference is dropped, so the old clip cannot keep
             ' playing.
             fgmVideo1.Stop()
+            If Runtime.InteropServices.Marshal.IsComObject(fgmVideo1) Then Runtime.InteropServices.Marshal.ReleaseComObject(fgmVideo1)
         End If
         fgmVideo1 = Nothing
 
@@ -172,6 +173,7 @@ Partial Public Class FormMain
         'free any previously allocated FilgraphManager object
         If fgmVideo2 IsNot Nothing Then
             fgmVideo2.Stop()
+            If Runtime.InteropServices.Marshal.IsComObject(fgmVideo2) Then Runtime.InteropServices.Marshal.ReleaseComObject(fgmVideo2)
         End If
         fgmVideo2 = Nothing
 
@@ -235,13 +237,14 @@ Partial Public Class FormMain
                 'OKボタンがクリックされたとき、 選択されたファイル名を表示する
                 Clear_A()       'A動画に関係する全てのデータをクリアする
                 ' Clear_A runs before the new name is set, so marks from the previous clip are
-                ' never measured against the new one. Any failure while loading ends the handler
-                ' silently and skips UpdateTime.
+                ' never measured against the new one. Any failure while loading is reported and
+                ' skips UpdateTime.
                 txtFileName1.Text = _FileDlg.FileName
                 StartVideo1()
                 UpdateTime()
             End If
         Catch ex As Exception
+            Common.ShowMsgBox(Language.Msg_M0040(intLang), intLang)
         End Try
     End Sub 'btnSelectFile_Click
     Private Sub btnSelectFile2_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectFile2.Click
@@ -263,13 +266,14 @@ Partial Public Class FormMain
                 'OKボタンがクリックされたとき、 選択されたファイル名を表示する
                 Clear_B()       'B動画に関係する全てのデータをクリアする
                 ' Clear_B runs before the new name is set, so marks from the previous clip are
-                ' never measured against the new one. Any failure while loading ends the handler
-                ' silently and skips UpdateTime.
+                ' never measured against the new one. Any failure while loading is reported and
+                ' skips UpdateTime.
                 txtFileName2.Text = _FileDlg.FileName
                 StartVideo2()
                 UpdateTime()
             End If
         Catch ex As Exception
+            Common.ShowMsgBox(Language.Msg_M0040(intLang), intLang)
         End Try
     End Sub 'btnSelectFile_Click
 #End Region

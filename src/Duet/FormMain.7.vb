@@ -495,9 +495,9 @@ Partial Public Class FormMain
 
                 FileName = saveFileDialog.FileName
 
-                ' A name already ending in "cve" is kept as it is; any other name gets ".cve"
-                ' appended.
-                If Strings.Right(FileName, 3) <> "cve" Then
+                ' A name already ending in "cve" (in any case) is kept as it is; any other name gets
+                ' ".cve" appended.
+                If Strings.Right(FileName, 3).ToLower() <> "cve" Then
                     FileName = FileName & ".cve"
                 End If
 
@@ -562,9 +562,9 @@ Partial Public Class FormMain
                             File.Delete(tbCVEFileNameA.Text)
                         End If
                     End If
-
-                    tbCVEFileNameA.Text = FileName
                 End If
+
+                tbCVEFileNameA.Text = FileName
             End If
         Catch ex As Exception
             ShowMsgBox(Language.Msg_M0020(intLang), intLang)

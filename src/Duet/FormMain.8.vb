@@ -71,7 +71,7 @@ Partial Public Class FormMain
                     fileName = dialog.FileName
                     ' Makes sure the written file ends in "cve", so a name typed without an
                     ' extension still gets ".cve".
-                    If Not Strings.Right(fileName, 3) = "cve" Then
+                    If Not Strings.Right(fileName, 3).ToLower() = "cve" Then
                         fileName = fileName + ".cve"
                     End If
                     ' FreeFile gives a file number not yet in use. It stays open until FileClose
@@ -119,15 +119,15 @@ Partial Public Class FormMain
 
                     ' If side B was not loaded from a .cve, or was saved back to the same path,
                     ' the save only reports success. Saving to a different path offers to delete
-                    ' the old file, and then points side B at the new one.
+                    ' the old file. Either way side B then points at the new one.
                     If tbCVEFileNameB.Text = "" Or fileName = tbCVEFileNameB.Text Then
                         Common.ShowMsgBox(Language.Msg_M0010(intLang), intLang)
                     Else
                         If Common.ShowConfirm(Language.Msg_C0060(intLang) + System.IO.Path.GetFileName(tbCVEFileNameB.Text), intLang) Then
                             If File.Exists(tbCVEFileNameB.Text) Then File.Delete(tbCVEFileNameB.Text)
                         End If
-                        tbCVEFileNameB.Text = fileName
                     End If
+                    tbCVEFileNameB.Text = fileName
                 End If
             End If
         Catch ex As Exception
@@ -161,11 +161,11 @@ Partial Public Class FormMain
         ' lay out once.
         SuspendLayout()
 
+        Dim fileNumer As Integer
         Try
-            Dim fileNumer As Integer
 
             'Cve以外の拡張子はスキップ
-            If Not System.IO.Path.GetExtension(FileName) = ".cve" Then
+            If Not System.IO.Path.GetExtension(FileName).ToLower() = ".cve" Then
                 ResumeLayout()
                 Return
             End If
@@ -313,8 +313,9 @@ Partial Public Class FormMain
 
 
         Catch ex As Exception
-            ' A read error or an error while starting the video ends here. Fields already filled
-            ' keep their values.
+            ' A read error or an error while starting the video ends here. The file is closed;
+            ' fields already filled keep their values.
+            If fileNumer > 0 Then FileClose(fileNumer)
             Common.ShowMsgBox(Language.Msg_M0040(intLang), intLang)
         End Try
         ResumeLayout()
@@ -339,10 +340,10 @@ Partial Public Class FormMain
     Public Sub LoadCveB(ByVal FileName As String)
         SuspendLayout()
 
+        Dim fileNumer As Integer
         Try
-            Dim fileNumer As Integer
             'Cve以外の拡張子はスキップ
-            If Not System.IO.Path.GetExtension(FileName) = ".cve" Then
+            If Not System.IO.Path.GetExtension(FileName).ToLower() = ".cve" Then
                 ResumeLayout()
                 Return
             End If
@@ -479,6 +480,7 @@ Partial Public Class FormMain
 
 
         Catch ex As Exception
+            If fileNumer > 0 Then FileClose(fileNumer)
             Common.ShowMsgBox(Language.Msg_M0040(intLang), intLang)
         End Try
         ResumeLayout()
@@ -573,8 +575,10 @@ Partial Public Class FormMain
         tbHonsuA.Text = ""
         tbResultA.Text = ""
 
-        ' Releases the side-A video object. The picture box then shows NoMovie.png, a path
-        ' relative to the working folder, and is hidden.
+        ' Releases the side-A video object (a COM graph at once, with its file and video window).
+        ' The picture box then shows NoMovie.png, a path relative to the working folder, and is
+        ' hidden.
+        If fgmVideo1 IsNot Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(fgmVideo1) Then Runtime.InteropServices.Marshal.ReleaseComObject(fgmVideo1)
         fgmVideo1 = Nothing
         pbVideo1.ImageLocation = "NoMovie.png"
         pbVideo1.Refresh()
@@ -670,6 +674,7 @@ Partial Public Class FormMain
         tbHonsuB.Text = ""
         tbResultB.Text = ""
 
+        If fgmVideo2 IsNot Nothing AndAlso Runtime.InteropServices.Marshal.IsComObject(fgmVideo2) Then Runtime.InteropServices.Marshal.ReleaseComObject(fgmVideo2)
         fgmVideo2 = Nothing
         pbVideo2.ImageLocation = "NoMovie.png"
         pbVideo2.Refresh()

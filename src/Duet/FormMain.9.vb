@@ -154,6 +154,7 @@ Partial Public Class FormMain
         ' Set TargetSide before ShowDialog so the dialog knows which player it adjusts.
         objFormTimeConsole.TargetSide = "A"
         objFormTimeConsole.ShowDialog()
+        objFormTimeConsole.Dispose()
 
         ' ShowDialog is modal, so this runs only after the dialog closes and shows the adjusted
         ' time.
@@ -167,6 +168,7 @@ Partial Public Class FormMain
         Dim objFormTimeConsole As New FormTimeConsole
         objFormTimeConsole.TargetSide = "B"
         objFormTimeConsole.ShowDialog()
+        objFormTimeConsole.Dispose()
 
         UpdateTime()
     End Sub

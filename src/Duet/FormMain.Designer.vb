@@ -1369,6 +1369,7 @@ Partial Class FormMain
         Me.txTimeA1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
         resources.ApplyResources(Me.txTimeA1, "txTimeA1")
         Me.txTimeA1.Name = "txTimeA1"
+        Me.txTimeA1.ReadOnly = True
         Me.txTimeA1.TabStop = False
         '
         'txPointB0

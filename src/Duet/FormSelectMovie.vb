@@ -152,8 +152,8 @@ Public Class FormSelectMovie
                 ' A thumbnail is the jpg with the same base name in _ThumbNail; without it the box
                 ' stays blank.
                 If System.IO.File.Exists(IO.Path.Combine(thumPath, name & ".jpg")) Then
-                    ' Image.FromFile keeps the jpg open while the image lives.
-                    pcbx(i).Image = System.Drawing.Image.FromFile(IO.Path.Combine(thumPath, name & ".jpg"))
+                    ' Read from a copy in memory, so the jpg is not kept open after the dialog closes.
+                    pcbx(i).Image = System.Drawing.Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(IO.Path.Combine(thumPath, name & ".jpg"))))
                 End If
 
                 'Label
@@ -181,6 +181,8 @@ Public Class FormSelectMovie
 
 
         Catch ex As Exception
+
+            lbPanelMsg.Text = Language.SelectVideo_lbPanelMsg3_Text(intLang)
 
         End Try
 

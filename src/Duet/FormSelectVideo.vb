@@ -7,6 +7,8 @@ Public Class FormSelectVideo
 
     Dim cFormWaitDialog As FormWaitDialog
     Dim intLang As Integer = 0
+    ' 終了イベント未着の変換プロセス数
+    Dim intConvertRunning As Integer = 0
 
     ''' <summary>
     ''' Form読込イベント
@@ -139,8 +141,16 @@ Public Class FormSelectVideo
 
             strFileName = Path.GetFileName(fileGiven(i))
 
-            ' ファイルコピー
-            File.Copy(fileGiven(i), Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName), True)
+            ' ファイルコピー (A file already in the work folder is not copied onto itself, which
+            ' would empty it. One that cannot be copied, e.g. a locked one, is reported and the
+            ' others are still copied.)
+            Try
+                If Path.GetFullPath(fileGiven(i)) <> Path.GetFullPath(Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName)) Then
+                    File.Copy(fileGiven(i), Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName), True)
+                End If
+            Catch ex As Exception
+                ShowMsgBox(Language.Msg_M0040(intLang), intLang)
+            End Try
 
         Next
 
@@ -158,14 +168,14 @@ Public Class FormSelectVideo
     Private Sub btFileAdd_Click(ByVal sender As System.Object, _
                                 ByVal e As System.EventArgs) Handles btFileAdd.Click
 
-        ' Any exception here is swallowed, so a failed copy skips CreateThumbNail and leaves the
-        ' list hidden with conversion disabled.
+        ' A file that cannot be copied is reported and the list is still rebuilt. Any other
+        ' exception here is swallowed, which skips CreateThumbNail.
         Try
 
             Dim dlg As New OpenFileDialog()
             Dim strInitDir As String
             ' 起動ディレクトリの指定
-            strInitDir = 17
+            strInitDir = Environment.GetFolderPath(Environment.SpecialFolder.MyComputer)
 
             'タイトルを設定する
             dlg.Title = Language.SelectVideo_File_Title(intLang)
@@ -194,8 +204,14 @@ Public Class FormSelectVideo
                     Dim strFileName As String
                     strFileName = Path.GetFileName(files)
 
-                    ' ファイルコピー
-                    File.Copy(files, Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName), True)
+                    ' ファイルコピー (as on a drop)
+                    Try
+                        If Path.GetFullPath(files) <> Path.GetFullPath(Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName)) Then
+                            File.Copy(files, Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName), True)
+                        End If
+                    Catch ex As Exception
+                        ShowMsgBox(Language.Msg_M0040(intLang), intLang)
+                    End Try
 
                 Next files
 
@@ -327,7 +343,7 @@ Public Class FormSelectVideo
         cproc = New Process()
 
         ' パラメータを設定する
-        cproc.StartInfo.WorkingDirectory = "Module"
+        cproc.StartInfo.WorkingDirectory = Path.Combine(strModule, "Module")
         cproc.StartInfo.FileName = Path.Combine(strModule, "Module", "ConvertVideo.bat")
         ' The script gets five quoted arguments in this order: source, destination, VIDEO_QUALITY,
         ' backup folder, thumbnail path. The quotes keep paths with spaces as single arguments.
@@ -349,6 +365,7 @@ Public Class FormSelectVideo
 
         ' 別のプロセスを起動する
         cproc.Start()
+        intConvertRunning += 1
 
         '変換プロセスユニークID取得
         cFormWaitDialog.intConvertProc(Cnt) = cproc.Id
@@ -369,6 +386,11 @@ Public Class FormSelectVideo
 
         Dim intCnt As Integer
         Dim cproc As Process
+
+        ' Every started conversion raises this event once. The forms close only at the last one,
+        ' so that no later event is sent to a disposed form.
+        intConvertRunning -= 1
+        If intConvertRunning > 0 Then Exit Sub
 
         '全てのプロセス終了チェック
         For intCnt = 0 To cFormWaitDialog.intConvertProc.Length - 1
@@ -413,7 +435,14 @@ Public Class FormSelectVideo
         btFileAdd.Enabled = False
         btConvertAll.Enabled = False
 
+        Dim objOldControls(pnVideoList.Controls.Count - 1) As Control
+        pnVideoList.Controls.CopyTo(objOldControls, 0)
         pnVideoList.Controls.Clear()
+        ' The old rows are disposed, with the thumbnails' images that keep their jpeg files open.
+        For Each objOld As Control In objOldControls
+            If TypeOf objOld Is PictureBox AndAlso CType(objOld, PictureBox).Image IsNot Nothing Then CType(objOld, PictureBox).Image.Dispose()
+            objOld.Dispose()
+        Next
         ' Controls.Clear removed the designer label from the panel, so a new one is created and
         ' the field is pointed at it for the Exit_CreateThumbNail messages.
         lbPanelMsg = New System.Windows.Forms.Label
@@ -428,7 +457,7 @@ Public Class FormSelectVideo
         cproc = New Process()
 
         ' パラメータを設定する
-        cproc.StartInfo.WorkingDirectory = "Module"
+        cproc.StartInfo.WorkingDirectory = Path.Combine(strModule, "Module")
         cproc.StartInfo.FileName = Path.Combine(strModule, "Module", "CreateThumbNail.bat")
         cproc.StartInfo.Arguments = """" & GetRegistry("MAIN_DIRECTORY") & """"
         cproc.StartInfo.WindowStyle = ProcessWindowStyle.Hidden

@@ -84,7 +84,7 @@ Public Class FormTimeSheet
 
         For Each strFile As String In Files
             'Cve以外の拡張子はスキップ
-            If Not Path.GetExtension(strFile) = ".cve" Then Continue For
+            If Not Path.GetExtension(strFile).ToLower() = ".cve" Then Continue For
             Dim strRow(20) As String
             Try
                 Dim strLines As New List(Of String)(File.ReadAllLines(strFile))

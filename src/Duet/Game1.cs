@@ -824,7 +824,6 @@ namespace Duet {
                             Down = false;
                     }
 
-                    AnimatedBG[SelectedBG].Update(gameTime, this.Window.ClientBounds);
                     LevelBlackLayer.Update(gameTime, this.Window.ClientBounds);
                     foreach (AutomatedSprite sprite in LevelBTNBGLayer) { sprite.Update(gameTime, this.Window.ClientBounds); }
                     LevelBTNInterface.Update(gameTime, this.Window.ClientBounds);

@@ -293,14 +293,13 @@ Public Class Language
     Public Shared ReadOnly Msg_C0050() As String = {"取り込み処理を中断します" & vbCr & "よろしいですか？", _
                                                     "Interrupt the capture process" & vbCr & "Sure you want to run?"}
     ''' <summary>
-    ''' The old file name is expected to be appended after this text. The Japanese text ends with a
-    ''' vbCr after the heading, but the English text does not, so whatever is appended lands in a
-    ''' different position in each language.
+    ''' The old file name is expected to be appended after this text, on a line of its own after
+    ''' the heading in each language.
     ''' </summary>
     Public Shared ReadOnly Msg_C0060() As String = {"ファイル名が変更されました。" & vbCr & "変更前のファイルを削除しますか？" & vbCr & vbCr & _
                                                     "＜変更前のファイル名＞" & vbCr, _
                                                     "File name has been changed." & vbCr & "Are you sure you want to delete the file before the change?" & vbCr & vbCr & _
-                                                    "<File name before the change>"}
+                                                    "<File name before the change>" & vbCr}
     ''' <summary>
     ''' Like Msg_C0040, this starts with a particle or colon and needs a file name in front of it to
     ''' read correctly.

@@ -778,7 +778,9 @@ namespace Duet
                 case LevelState.LevelPause:
 
                     GamePadState ccurrentState = GamePad.GetState(PlayerIndex.One);
-                    if (ccurrentState.Buttons.Back == ButtonState.Pressed)
+                    // The press that paused the level is still held for a few frames; only a new
+                    // press leaves it.
+                    if (ccurrentState.Buttons.Back == ButtonState.Pressed && prvBackState == ButtonState.Released)
                     {
                         ((Game1)(Game)).levels.Visible = false;
                         ((Game1)(Game)).levels.Enabled = false;
@@ -830,6 +832,7 @@ namespace Duet
                     #endregion
             }
 
+            prvBackState = GamePad.GetState(PlayerIndex.One).Buttons.Back;
             // base.Update is called after the switch in every state, so the base component's
             // update runs each frame whichever branch was taken.
             base.Update(gameTime);

@@ -72,6 +72,8 @@ namespace Duet
 
         public static LevelState currentLevelState;
         public LevelState PrvLevelState = LevelState.Title;
+        // Back as it was on the previous frame, so that the pause leaves only on a new press.
+        ButtonState prvBackState = ButtonState.Released;
 
         int failedcollisionPause;
         bool isReversing;

@@ -143,9 +143,8 @@ Public Class ControlBar
     'pbWaku MouseUp
     Private Sub pbWaku_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbWaku.MouseUp
         If e.Button <> Windows.Forms.MouseButtons.Left Then Return
-        ' With the designer sizes this divisor is 101-8-4+4 = 93, so a click at X 93 or more
-        ' reaches Duration.
-        dblPosition = dblDuration * (e.X / ((pbBack.Left + pbBack.Width - pbMark.Width) - (pbMark.Width / 2)))
+        ' With the designer sizes this divisor is 101, as for pbProgress and the marker.
+        dblPosition = dblDuration * (e.X / ((pbBack.Left + pbBack.Width - pbMark.Width) + (pbMark.Width / 2)))
         setPosition()
         Me.Refresh()
         RaiseEvent Event_Change()
@@ -178,9 +177,9 @@ Public Class ControlBar
         tbPosition.Text = dblPosition.ToString("F2")
         tbDuration.Text = dblDuration.ToString("F2")
 
-        ' Maps Position onto 0..100 pixels, e.g. 25 of 100 gives Left 25. Duration must not be
-        ' zero: 0/0 is NaN, and NaN cannot be converted to Integer.
-        pbMark.Left = dblPosition / dblDuration * 100
+        ' Maps Position onto 0..100 pixels, e.g. 25 of 100 gives Left 25. A Duration of zero
+        ' (0/0 is NaN, which cannot be converted to Integer) puts the marker at the start.
+        pbMark.Left = If(dblDuration = 0, 0, dblPosition / dblDuration * 100)
         intLeft = pbMark.Left
         If intLeft < 0 Then intLeft = 0
         ' Progress width follows the marker, and a negative width is not a valid size.
