@@ -121,6 +121,13 @@ Public Class CaptureTests
         Assert.False(File.Exists(Path.Combine(UI.WorkDir, "spare.mpg")))
         Assert.Null(Find("pbspare.mpg"))
 
+        ' Closing the window while its list is still loading leaves the program running.
+        UI.Run(Sub() objCapture.Close())
+        UI.Run(Sub() UI.Main.miFileMTS.PerformClick())
+        UI.Run(Sub() Application.OpenForms.OfType(Of FormSelectVideo)().Last().Close())
+        Threading.Thread.Sleep(3000)
+        OpenCapture()
+
         UI.Run(Sub() objCapture.btConvertAll.PerformClick())
         WaitUntil(Function() objCapture.IsDisposed)
         Assert.True(File.Exists(Path.Combine(DayDir, "lap1.mts.avi")))

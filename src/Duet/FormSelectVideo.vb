@@ -9,6 +9,8 @@ Public Class FormSelectVideo
     Dim intLang As Integer = 0
     ' 終了イベント未着の変換プロセス数
     Dim intConvertRunning As Integer = 0
+    ' 最後に起動したサムネイル生成プロセス
+    Dim cThumbNailProc As Process
 
     ''' <summary>
     ''' Form読込イベント
@@ -61,6 +63,20 @@ Public Class FormSelectVideo
 
         'サムネイル生成
         CreateThumbNail()
+
+    End Sub
+
+    ''' <summary>
+    ''' Form終了イベント
+    ''' </summary>
+    ''' <param name="sender">イベント発生元オブジェクト</param>
+    ''' <param name="e">イベント引数</param>
+    ''' <remarks>A thumbnail run that is still going is released, so that its end is not sent to
+    ''' the closed form.</remarks>
+    Private Sub FormSelectVideo_FormClosed(ByVal sender As Object, _
+                                           ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+
+        If cThumbNailProc IsNot Nothing Then cThumbNailProc.Dispose()
 
     End Sub
 
@@ -469,6 +485,7 @@ Public Class FormSelectVideo
         ' conversion.
         AddHandler cproc.Exited, AddressOf Exit_CreateThumbNail
         cproc.EnableRaisingEvents = True
+        cThumbNailProc = cproc
 
         ' 別のプロセスを起動する
         cproc.Start()
