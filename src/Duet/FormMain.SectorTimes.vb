@@ -101,9 +101,9 @@ Partial Public Class FormMain
 
         Next
 
-        Dim sectorA As TextBox
-        Dim sectorB As TextBox
-        Dim _time As TextBox
+        Dim pointA As TextBox
+        Dim pointB As TextBox
+        Dim timeC As TextBox
 
         ' With no start marked, the combo stays on "Start". Otherwise it moves on to Sector 1, and
         ' the loop below moves it further.
@@ -123,41 +123,41 @@ Partial Public Class FormMain
         End If
 
         For i As Integer = 1 To 18
-            sectorA = CType(Controls.Find("txPointA" & i.ToString, True)(0), TextBox)
+            pointA = CType(Controls.Find("txPointA" & i.ToString, True)(0), TextBox)
             Dim diffA = CType(Controls.Find("txSectorA" & i.ToString, True)(0), TextBox)
-            Dim dk = CType(Controls.Find("txTimeA" & i.ToString, True)(0), TextBox)
+            Dim timeA = CType(Controls.Find("txTimeA" & i.ToString, True)(0), TextBox)
 
             Dim btA = CType(Controls.Find("btSectorA" & i.ToString, True)(0), Button)
             ' Fallback base when no earlier point is marked, including the start. The sector time
             ' is then the raw position.
-            Dim pp As String = "0.0"
+            Dim prevA As String = "0.0"
             ' Finds the nearest earlier marked point, so an unmarked sector is skipped rather than
             ' treated as zero. Example: A0=2.000, A1 empty, A2=10.500 gives sector 2 = 8.500.
             For j As Integer = i To 1 Step -1
 
-                Dim ss = CType(Controls.Find("txPointA" & (j - 1).ToString, True)(0), TextBox)
+                Dim prevPoint = CType(Controls.Find("txPointA" & (j - 1).ToString, True)(0), TextBox)
 
-                If ss.Text <> "" Then
-                    pp = ss.Text
+                If prevPoint.Text <> "" Then
+                    prevA = prevPoint.Text
                     Exit For
                 End If
             Next j
-            If sectorA.Text <> "" Then
+            If pointA.Text <> "" Then
 
 
                 ' CDbl throws if a point box holds text that is not a number, and that aborts the
                 ' rest of the rebuild.
-                diffA.Text = Format(CDbl(sectorA.Text) - CDbl(pp), "0.000")
+                diffA.Text = Format(CDbl(pointA.Text) - CDbl(prevA), "0.000")
                 diffA.BackColor = Color.FromArgb(255, 192, 192)
 
                 ' Cumulative time is measured from the start point. Without a start it is the raw
                 ' video position.
                 If txPointA0.Text = "" Then
-                    dk.Text = Format(CDbl(sectorA.Text), "0.000")
+                    timeA.Text = Format(CDbl(pointA.Text), "0.000")
                 Else
-                    dk.Text = Format(CDbl(sectorA.Text) - CDbl(txPointA0.Text), "0.000")
+                    timeA.Text = Format(CDbl(pointA.Text) - CDbl(txPointA0.Text), "0.000")
                 End If
-                dk.BackColor = Color.FromArgb(255, 192, 192)
+                timeA.BackColor = Color.FromArgb(255, 192, 192)
 
                 btA.Enabled = True
                 btA.BackColor = Color.Red
@@ -171,33 +171,33 @@ Partial Public Class FormMain
                 End If
             End If
 
-            sectorB = CType(Controls.Find("txPointB" & i.ToString, True)(0), TextBox)
+            pointB = CType(Controls.Find("txPointB" & i.ToString, True)(0), TextBox)
 
             Dim diffB = CType(Controls.Find("txSectorB" & i.ToString, True)(0), TextBox)
-            Dim kb = CType(Controls.Find("txTimeB" & i.ToString, True)(0), TextBox)
+            Dim timeB = CType(Controls.Find("txTimeB" & i.ToString, True)(0), TextBox)
 
             Dim btB = CType(Controls.Find("btSectorB" & i.ToString, True)(0), Button)
-            Dim qq As String = "0.0"
+            Dim prevB As String = "0.0"
             For j As Integer = i To 1 Step -1
 
-                Dim ss = CType(Controls.Find("txPointB" & (j - 1).ToString, True)(0), TextBox)
+                Dim prevPoint = CType(Controls.Find("txPointB" & (j - 1).ToString, True)(0), TextBox)
 
-                If ss.Text <> "" Then
-                    qq = ss.Text
+                If prevPoint.Text <> "" Then
+                    prevB = prevPoint.Text
                     Exit For
                 End If
             Next j
-            If sectorB.Text <> "" Then
+            If pointB.Text <> "" Then
 
-                diffB.Text = Format(CDbl(sectorB.Text) - CDbl(qq), "0.000")
+                diffB.Text = Format(CDbl(pointB.Text) - CDbl(prevB), "0.000")
                 diffB.BackColor = Color.FromArgb(192, 192, 255)
 
                 If txPointB0.Text = "" Then
-                    kb.Text = Format(CDbl(sectorB.Text), "0.000")
+                    timeB.Text = Format(CDbl(pointB.Text), "0.000")
                 Else
-                    kb.Text = Format(CDbl(sectorB.Text) - CDbl(txPointB0.Text), "0.000")
+                    timeB.Text = Format(CDbl(pointB.Text) - CDbl(txPointB0.Text), "0.000")
                 End If
-                kb.BackColor = Color.FromArgb(192, 192, 255)
+                timeB.BackColor = Color.FromArgb(192, 192, 255)
                 btB.Enabled = True
                 btB.BackColor = Color.Blue
                 If i < 18 Then
@@ -206,23 +206,23 @@ Partial Public Class FormMain
             End If
 
             Dim diffC = CType(Controls.Find("txSectorC" & i.ToString, True)(0), TextBox)
-            _time = CType(Controls.Find("txTimeC" & i.ToString, True)(0), TextBox)
-            ' A comparison is only shown when both runs have this sector marked. dk and kb hold
-            ' values from this pass only in that case.
-            If sectorA.Text <> "" And sectorB.Text <> "" Then
+            timeC = CType(Controls.Find("txTimeC" & i.ToString, True)(0), TextBox)
+            ' A comparison is only shown when both runs have this sector marked.
+            ' timeA and timeB hold values from this pass only in that case.
+            If pointA.Text <> "" And pointB.Text <> "" Then
 
                 ' Sign is A minus B, so a positive value means run A took longer. Example: A
                 ' 12.400, B 12.100 gives 0.300, shown in red.
-                _time.Text = Format(CDbl(dk.Text) - CDbl(kb.Text), "0.000")
+                timeC.Text = Format(CDbl(timeA.Text) - CDbl(timeB.Text), "0.000")
                 ' These are the differences of the already rounded three-decimal sector texts, not
                 ' of the raw positions.
                 diffC.Text = Format(CDbl(diffA.Text) - CDbl(diffB.Text), "0.000")
 
                 diffC.BackColor = Color.White
-                _time.BackColor = Color.White
+                timeC.BackColor = Color.White
                 ' Zero and negative results keep the blue reset colour. Only a slower A turns red.
-                If CDbl(_time.Text) > 0 Then
-                    _time.ForeColor = Color.Red
+                If CDbl(timeC.Text) > 0 Then
+                    timeC.ForeColor = Color.Red
                 End If
                 If CDbl(diffC.Text) > 0 Then
                     diffC.ForeColor = Color.Red

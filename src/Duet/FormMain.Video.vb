@@ -65,27 +65,27 @@ Partial Public Class FormMain
     Private Sub DisplayTime()
         Try
             If fgmVideo1 IsNot Nothing Then
-                Dim _ControlBarPlay As IMediaPosition = CType(fgmVideo1, IMediaPosition)
+                Dim _MediaPosition As IMediaPosition = CType(fgmVideo1, IMediaPosition)
                 If txPointA0.Text <> "" Then
                     ' CDbl parses with the current culture. That matches the CStr that SetA used
                     ' to write this text, so the two must keep using the same culture.
-                    txTimerA.Text = Format(_ControlBarPlay.CurrentPosition - CDbl(txPointA0.Text), "0.000")
+                    txTimerA.Text = Format(_MediaPosition.CurrentPosition - CDbl(txPointA0.Text), "0.000")
                     btSetTimeA.Enabled = True
                 End If
                 ' The trackbar only receives positions between 0 and Duration. Any value outside
                 ' that range leaves the bar where it was.
-                If _ControlBarPlay.CurrentPosition >= 0 And _ControlBarPlay.CurrentPosition <= _ControlBarPlay.Duration Then
-                    ControlBarA.Position = _ControlBarPlay.CurrentPosition
+                If _MediaPosition.CurrentPosition >= 0 And _MediaPosition.CurrentPosition <= _MediaPosition.Duration Then
+                    ControlBarA.Position = _MediaPosition.CurrentPosition
                 End If
             End If
             If fgmVideo2 IsNot Nothing Then
-                Dim _ControlBarPlay As IMediaPosition = CType(fgmVideo2, IMediaPosition)
+                Dim _MediaPosition As IMediaPosition = CType(fgmVideo2, IMediaPosition)
                 If txPointB0.Text <> "" Then
-                    txTimerB.Text = Format(_ControlBarPlay.CurrentPosition - CDbl(txPointB0.Text), "0.000")
+                    txTimerB.Text = Format(_MediaPosition.CurrentPosition - CDbl(txPointB0.Text), "0.000")
                     btSetTimeB.Enabled = True
                 End If
-                If _ControlBarPlay.CurrentPosition >= 0 And _ControlBarPlay.CurrentPosition <= _ControlBarPlay.Duration Then
-                    ControlBarB.Position = _ControlBarPlay.CurrentPosition
+                If _MediaPosition.CurrentPosition >= 0 And _MediaPosition.CurrentPosition <= _MediaPosition.Duration Then
+                    ControlBarB.Position = _MediaPosition.CurrentPosition
                 End If
             End If
 
@@ -316,32 +316,32 @@ Partial Public Class FormMain
 
 #Region " Move A "
     Private Sub ChangeVideoPositionA(_Time As Double)
-        Dim _ControlBarPlay As IMediaPosition = CType(fgmVideo1, IMediaPosition)
+        Dim _MediaPosition As IMediaPosition = CType(fgmVideo1, IMediaPosition)
         ' CType of Nothing yields Nothing, so this returns when no video has been loaded.
-        If _ControlBarPlay Is Nothing Then Return
+        If _MediaPosition Is Nothing Then Return
         ' Pauses before moving and resets the caption to Play, so the Play/Pause toggle stays in
         ' step with the graph.
         fgmVideo1.Pause()
         btPlayA.Text = Language.Main_btPlayA_Text(intLang)
         ' A step that would go before 0 is dropped rather than clamped. For example, at 0.3 s a
         ' -0.5 step does nothing, though the video is still paused.
-        If _ControlBarPlay.CurrentPosition + _Time < 0 Then
+        If _MediaPosition.CurrentPosition + _Time < 0 Then
             Exit Sub
         End If
-        _ControlBarPlay.CurrentPosition += _Time
+        _MediaPosition.CurrentPosition += _Time
         pbVideo1.Refresh()
     End Sub
     Private Sub ChangeVideoPositionB(_Time As Double)
-        Dim _ControlBarPlay As IMediaPosition = CType(fgmVideo2, IMediaPosition)
-        If _ControlBarPlay Is Nothing Then Return
+        Dim _MediaPosition As IMediaPosition = CType(fgmVideo2, IMediaPosition)
+        If _MediaPosition Is Nothing Then Return
         fgmVideo2.Pause()
         btPlayB.Text = Language.Main_btPlayB_Text(intLang)
         ' A step that would go before 0 is dropped rather than clamped. For example, at 0.3 s a
         ' -0.5 step does nothing, though the video is still paused.
-        If _ControlBarPlay.CurrentPosition + _Time < 0 Then
+        If _MediaPosition.CurrentPosition + _Time < 0 Then
             Exit Sub
         End If
-        _ControlBarPlay.CurrentPosition += _Time
+        _MediaPosition.CurrentPosition += _Time
         pbVideo2.Refresh()
     End Sub
     Private Sub btPlusA1_Click(sender As Object, e As System.EventArgs) Handles btPlusA1.Click
@@ -503,14 +503,14 @@ Partial Public Class FormMain
 #End Region
 
 #Region " Set Time "
-    Private Sub btSectorA_Click(sender As System.Object, e As System.EventArgs) Handles btSetA.Click
+    Private Sub btSetA_Click(sender As System.Object, e As System.EventArgs) Handles btSetA.Click
         Try
             SetA()
             UpdateTime()
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub btSectorB_Click(sender As System.Object, e As System.EventArgs) Handles btSetB.Click
+    Private Sub btSetB_Click(sender As System.Object, e As System.EventArgs) Handles btSetB.Click
         Try
             SetB()
             UpdateTime()
@@ -533,48 +533,48 @@ Partial Public Class FormMain
     ''' texts match, and any other selection changes nothing.
     ''' </summary>
     Private Sub SetA()
-        Dim _ControlBarPlay As IMediaPosition = CType(fgmVideo1, IMediaPosition)
-        If _ControlBarPlay Is Nothing Then Return
+        Dim _MediaPosition As IMediaPosition = CType(fgmVideo1, IMediaPosition)
+        If _MediaPosition Is Nothing Then Return
         If cbSectorA.Text = "Start" Then
             ' Setting the Start mark is what lets DisplayTime show the elapsed time and enable
             ' btSetTimeA.
-            txPointA0.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA0.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 1" Then
-            txPointA1.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA1.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 2" Then
-            txPointA2.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA2.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 3" Then
-            txPointA3.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA3.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 4" Then
-            txPointA4.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA4.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 5" Then
-            txPointA5.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA5.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 6" Then
-            txPointA6.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA6.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 7" Then
-            txPointA7.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA7.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 8" Then
-            txPointA8.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA8.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 9" Then
-            txPointA9.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA9.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 10" Then
-            txPointA10.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA10.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 11" Then
-            txPointA11.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA11.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 12" Then
-            txPointA12.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA12.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 13" Then
-            txPointA13.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA13.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 14" Then
-            txPointA14.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA14.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 15" Then
-            txPointA15.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA15.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 16" Then
-            txPointA16.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA16.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 17" Then
-            txPointA17.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA17.Text = CStr(_MediaPosition.CurrentPosition)
         ElseIf cbSectorA.Text = "Sector 18" Then
-            txPointA18.Text = CStr(_ControlBarPlay.CurrentPosition)
+            txPointA18.Text = CStr(_MediaPosition.CurrentPosition)
         End If
     End Sub
 #End Region
