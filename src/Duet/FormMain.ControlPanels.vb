@@ -12,7 +12,7 @@ Partial Public Class FormMain
     Private Sub SetControlPanelA()
 
         '1280x720に適するように再調整
-        If Me.Width < 1280 Then
+        If Me.Width < Constant.FORM_MAIN_SIZE_X Then
             'Panel
             pnControlerA.Size = New Size(310, 115)
 
@@ -176,7 +176,7 @@ Partial Public Class FormMain
     Private Sub SetControlPanelB()
 
         'スクリーン
-        If Me.Width < 1280 Then
+        If Me.Width < Constant.FORM_MAIN_SIZE_X Then
 
             'Panel
             pnControlerB.Size = New Size(310, 115)
@@ -327,7 +327,7 @@ Partial Public Class FormMain
     Private Sub SetSectorBtnA()
 
         '縮小
-        If Me.Width < 1280 Then
+        If Me.Width < Constant.FORM_MAIN_SIZE_X Then
             'Panel
             pnBtnA.Size = New Size(500, 25)
             ' In this layout the section buttons form a single 25-high row.

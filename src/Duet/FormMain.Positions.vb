@@ -540,7 +540,7 @@ Partial Public Class FormMain
 
                 ' CR is dropped and LF becomes "<|>", so a multi-line memo stays on one line of
                 ' the file and a reader must split on that marker.
-                PrintLine(FileNo, tbMemoA.Text.Replace(vbCr, "").Replace(vbLf, "<|>"))
+                PrintLine(FileNo, tbMemoA.Text.Replace(vbCr, "").Replace(vbLf, Constant.KUGIRI))
 
                 PrintLine(FileNo, tbNoA.Text)
                 PrintLine(FileNo, tbNameA.Text)

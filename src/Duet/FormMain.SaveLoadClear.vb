@@ -107,7 +107,7 @@ Partial Public Class FormMain
                     ' "<|>" so the whole memo fits on one file line. Loading turns "<|>" back into
                     ' vbCrLf, so a memo that itself contains "<|>" comes back with a line break
                     ' there.
-                    PrintLine(fileNumer, tbMemoB.Text.Replace(vbCr, "").Replace(vbLf, "<|>"))
+                    PrintLine(fileNumer, tbMemoB.Text.Replace(vbCr, "").Replace(vbLf, Constant.KUGIRI))
                     PrintLine(fileNumer, tbNoB.Text)
                     PrintLine(fileNumer, tbNameB.Text)
                     PrintLine(fileNumer, tbHonsuB.Text)
@@ -279,7 +279,7 @@ Partial Public Class FormMain
                     tbRearA.Text = strBuf
                 ElseIf count = 25 Then
                     ' Restores the line breaks encoded as "<|>" when the memo was saved.
-                    tbMemoA.Text = strBuf.Replace("<|>", vbCrLf)
+                    tbMemoA.Text = strBuf.Replace(Constant.KUGIRI, vbCrLf)
                 ElseIf count = 26 Then
                     tbNoA.Text = strBuf
                 ElseIf count = 27 Then
@@ -449,7 +449,7 @@ Partial Public Class FormMain
                 ElseIf count = 24 Then
                     tbRearB.Text = strBuf
                 ElseIf count = 25 Then
-                    tbMemoB.Text = strBuf.Replace("<|>", vbCrLf)
+                    tbMemoB.Text = strBuf.Replace(Constant.KUGIRI, vbCrLf)
                 ElseIf count = 26 Then
                     tbNoB.Text = strBuf
                 ElseIf count = 27 Then

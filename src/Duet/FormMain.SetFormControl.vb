@@ -33,7 +33,7 @@ Partial Public Class FormMain
             intFormH = intPanelH + 398
 
             ' The form is never shorter than 720, even when the width gives small panels.
-            If intFormH < 720 Then intFormH = 720
+            If intFormH < Constant.FORM_MAIN_SIZE_Y Then intFormH = Constant.FORM_MAIN_SIZE_Y
 
             ' When the working area is shorter than the form, height wins. The panel width is
             ' recomputed from the height at 16:9 and the form width follows. For a 700 px working
@@ -50,7 +50,7 @@ Partial Public Class FormMain
 
             ' Below 1280 wide, the computed sizes are not used. Panels get a fixed 496 x 279
             ' (16:9), the mark panels are hidden and the caution text is shown.
-            If Me.Width < 1280 Then
+            If Me.Width < Constant.FORM_MAIN_SIZE_X Then
                 pnMarkA.Visible = False
                 pnMarkB.Visible = False
                 Call SetControlPanelA()

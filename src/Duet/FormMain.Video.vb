@@ -16,7 +16,7 @@ Partial Public Class FormMain
     ''' at y = 415. Each name looked up must exist, or Find(...)(0) throws.
     ''' </summary>
     Private Sub SetSectorBtnB()
-        If Width < 1280 Then
+        If Width < Constant.FORM_MAIN_SIZE_X Then
             pnBtnB.Size = New Size(500, 25)
             pnBtnB.Location = New Point(512, 647)
             btSectorB0.Size = New Size(50, 25)

@@ -22,7 +22,7 @@ Partial Public Class FormMain
         Dim Height As Integer
 
         If GetRegistry("FORM_SIZE_WIDTH") = "" Then
-            Width = 1280
+            Width = Constant.FORM_MAIN_SIZE_X
         Else
             ' Int drops any fraction, so "1280.9" gives 1280. A value that is not numeric throws
             ' here.
@@ -30,7 +30,7 @@ Partial Public Class FormMain
         End If
 
         If GetRegistry("FORM_SIZE_HEIGHT") = "" Then
-            Height = 720
+            Height = Constant.FORM_MAIN_SIZE_Y
         Else
             Height = Int(GetRegistry("FORM_SIZE_HEIGHT"))
         End If

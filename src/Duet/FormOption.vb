@@ -162,7 +162,7 @@ Public Class FormOption
         SetRegistry("BTN_NAME_PLUS_5", cbPlus5.Text)
         SetRegistry("BTN_NAME_PLUS_6", cbPlus6.Text)
 
-        SetRegistry("VERSION", "1.6.2")
+        SetRegistry("VERSION", Constant.VERSION)
 
         ' This runs after the registry writes, so if it fails the new settings are already saved
         ' and the dialog stays open.

@@ -107,7 +107,7 @@ Public Class FormSelectMovie
             If Not System.IO.Directory.Exists(filePath) Then System.IO.Directory.CreateDirectory(filePath)
             Dim fileList() As String = System.IO.Directory.GetFiles(filePath, "*.avi")
 
-            Dim thumPath As String = IO.Path.Combine(GetRegistry("MAIN_DIRECTORY"), FormMain.dtpFolderDate.Value.ToString("yyyyMMdd"), "_ThumbNail")
+            Dim thumPath As String = IO.Path.Combine(GetRegistry("MAIN_DIRECTORY"), FormMain.dtpFolderDate.Value.ToString("yyyyMMdd"), Constant.THUMBNAIL_DIR_NAME)
             If Not System.IO.Directory.Exists(thumPath) Then System.IO.Directory.CreateDirectory(thumPath)
 
             Dim pcbx(fileList.Length - 1) As PictureBox

@@ -327,11 +327,11 @@ Public Class FormSelectVideo
         If System.IO.Directory.Exists(strSaveDirectory) = False Then System.IO.Directory.CreateDirectory(strSaveDirectory)
 
         'サムネイル格納ディレクトリ
-        strThumbsDirectory = Path.Combine(strSaveDirectory, "_ThumbNail")
+        strThumbsDirectory = Path.Combine(strSaveDirectory, Constant.THUMBNAIL_DIR_NAME)
         If System.IO.Directory.Exists(strThumbsDirectory) = False Then System.IO.Directory.CreateDirectory(strThumbsDirectory)
 
         'バックアップ用のディレクトリ
-        strVideoBuck = Path.Combine(GetRegistry("MAIN_DIRECTORY"), "_BackupVideo")
+        strVideoBuck = Path.Combine(GetRegistry("MAIN_DIRECTORY"), Constant.BACKUP_DIR_NAME)
         If System.IO.Directory.Exists(strVideoBuck) = False Then System.IO.Directory.CreateDirectory(strVideoBuck)
 
         'ファイル名を指定する
