@@ -189,7 +189,7 @@ Partial Public Class FormMain
 
             ' Only "E" selects English (1). Any other value, including empty, gives Japanese (0).
             ' This index selects the text for every label below.
-            intLang = If((GetRegistry("LANGUAGE") = "E"), 1, 0)
+            intLang = If((GetRegistry("LANGUAGE") = "E"), Constant.LANG_EN, Constant.LANG_JP)
 
             '言語設定
             Me.Text = Language.Main_Form_Text(intLang)
@@ -261,7 +261,7 @@ Partial Public Class FormMain
             cbSwimTypeB.Items.Clear()
             ' Both language lists keep the same order, so a selected index means the same stroke
             ' in either language.
-            If intLang = 0 Then
+            If intLang = Constant.LANG_JP Then
                 cbSwimTypeA.Items.AddRange(itemsJ)
                 cbSwimTypeB.Items.AddRange(itemsJ)
 
@@ -280,7 +280,7 @@ Partial Public Class FormMain
             cbSwimPoolA.Items.Clear()
             cbSwimPoolB.DataSource = Nothing
             cbSwimPoolB.Items.Clear()
-            If intLang = 0 Then
+            If intLang = Constant.LANG_JP Then
                 cbSwimPoolA.Items.AddRange(itemsPJ)
                 cbSwimPoolB.Items.AddRange(itemsPJ)
 

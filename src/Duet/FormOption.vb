@@ -11,7 +11,7 @@ Public Class FormOption
 
         ' Index into the Language tables. It is 1 only for a stored "E", so any other or empty
         ' value gives Japanese (0).
-        intLang = If(GetRegistry("LANGUAGE") = "E", 1, 0)
+        intLang = If(GetRegistry("LANGUAGE") = "E", Constant.LANG_EN, Constant.LANG_JP)
 
         '-- 翻訳
         Text = Language.Option_Form_Text(intLang)

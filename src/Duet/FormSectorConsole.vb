@@ -23,7 +23,7 @@ Public Class FormSectorConsole
     Private Sub FormSectorConsole_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Only "E" selects index 1; any other value falls back to 0.
-        intLang = If(Common.GetRegistry("LANGUAGE") = "E", 1, 0)
+        intLang = If(Common.GetRegistry("LANGUAGE") = "E", Constant.LANG_EN, Constant.LANG_JP)
 
         Me.Text = Language.SectorConsole_Form_Text(intLang)
 

@@ -9,7 +9,7 @@ Public Class FormSelectMovie
     Private Sub FormSelectMovie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         '言語CD取得 0：日本語　1：英語
-        intLang = If(GetRegistry("LANGUAGE") <> "E", 0, 1)
+        intLang = If(GetRegistry("LANGUAGE") <> "E", Constant.LANG_JP, Constant.LANG_EN)
 
         '画面内の名称を表示
         Me.Text = Language.SelectMovie_Form_Text(intLang)               'Form text

@@ -22,7 +22,7 @@ Public Class FormSelectVideo
                                           ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' 表示言語設定
-        intLang = IIf(GetRegistry("LANGUAGE") <> "E", 0, 1)
+        intLang = If(GetRegistry("LANGUAGE") <> "E", Constant.LANG_JP, Constant.LANG_EN)
         ' 言語指定に対応するフォームテキストを設定する
         Me.Text = Language.SelectVideo_Form_Text(intLang)
         lbMsg1.Text = Language.SelectVideo_lbMsg1_Text(intLang)

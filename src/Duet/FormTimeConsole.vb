@@ -5,7 +5,7 @@ Public Class FormTimeConsole
 
     Private Sub FormTimeConsole_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        intLang = If(Common.GetRegistry("LANGUAGE") = "E", 1, 0)
+        intLang = If(Common.GetRegistry("LANGUAGE") = "E", Constant.LANG_EN, Constant.LANG_JP)
 
         Me.Text = Language.TimeConsole_Form_Text(intLang)
         btSetTime.Text = Language.TimeConsole_btSetTime_Text(intLang)

@@ -11,7 +11,7 @@ Public Class FormTimeSheet
 
     Private Sub FormTimeSheet_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        intLang = If(GetRegistry("LANGUAGE") = "E", 1, 0)
+        intLang = If(GetRegistry("LANGUAGE") = "E", Constant.LANG_EN, Constant.LANG_JP)
 
         Me.Text = Language.TimeSheet_Form_Text(intLang)
         btNew.Text = Language.TimeSheet_btNew_Text(intLang)

@@ -5,7 +5,7 @@ Public Class FormVersion
 
     Private Sub FormVersion_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        intLang = If(GetRegistry("LANGUAGE") = "E", 1, 0)
+        intLang = If(GetRegistry("LANGUAGE") = "E", Constant.LANG_EN, Constant.LANG_JP)
 
         Me.Text = Language.Version_Form_Text(intLang)
         lbVersion.Text = "Version " & Constant.VERSION

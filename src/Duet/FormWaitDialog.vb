@@ -8,7 +8,7 @@ Public Class FormWaitDialog
 
     Private Sub FormWaitDialog_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        intLang = If(GetRegistry("LANGUAGE") = "E", 1, 0)
+        intLang = If(GetRegistry("LANGUAGE") = "E", Constant.LANG_EN, Constant.LANG_JP)
 
         Me.Text = Language.Wait_Form_Text(intLang)
         lbMsg1.Text = Language.Wait_lbMsg1_Text(intLang)
