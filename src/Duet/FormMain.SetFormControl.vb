@@ -118,7 +118,7 @@ Partial Public Class FormMain
 
             ' A setting of "1" narrows each picture to 4:3 at the same height. For example, 279
             ' high gives 372 wide. The ground panels keep their 16:9 size.
-            If GetRegistry("VIDEO_ASPECT") = "1" Then
+            If GetRegistry("VIDEO_ASPECT") = Constant.VIDEO_ASPECT_43 Then
                 pbVideo1.Size = New Size(CInt(Int(pbVideo1.Size.Height / 3 * 4)), pbVideo1.Size.Height)
                 pbVideo2.Size = New Size(CInt(Int(pbVideo2.Size.Height / 3 * 4)), pbVideo2.Size.Height)
                 pbBack1.Size = New Size(CInt(Int(pbVideo1.Size.Height / 3 * 4)), pbVideo1.Size.Height)

@@ -40,14 +40,14 @@ Public Class FormOption
         ' the Desktop "_DUET" folder.
         If txFolderMain.Text = "" Then txFolderMain.Text = IO.Path.Combine(System.Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "_DUET")
 
-        If GetRegistry("VIDEO_ASPECT") = "1" Then rbDisplay43.Checked = True Else rbDisplay169.Checked = True
+        If GetRegistry("VIDEO_ASPECT") = Constant.VIDEO_ASPECT_43 Then rbDisplay43.Checked = True Else rbDisplay169.Checked = True
         ' Both aspect variants are matched, so the quality level survives an aspect change. Any
         ' other stored value, including the medium sizes and an empty one, selects the medium
         ' level.
-        If GetRegistry("VIDEO_QUALITY") = "480x360" Or GetRegistry("VIDEO_QUALITY") = "480x270" Then
+        If GetRegistry("VIDEO_QUALITY") = Constant.GAMEN_SIZE_L_43 Or GetRegistry("VIDEO_QUALITY") = Constant.GAMEN_SIZE_L_169 Then
             rbSizeL.Checked = True
         Else
-            If GetRegistry("VIDEO_QUALITY") = "1280x960" Or GetRegistry("VIDEO_QUALITY") = "1280x720" Then
+            If GetRegistry("VIDEO_QUALITY") = Constant.GAMEN_SIZE_H_43 Or GetRegistry("VIDEO_QUALITY") = Constant.GAMEN_SIZE_H_169 Then
                 rbSizeH.Checked = True
             Else
                 rbSizeM.Checked = True
@@ -114,7 +114,7 @@ Public Class FormOption
         SetRegistry("MAIN_DIRECTORY", txFolderMain.Text)
 
         '-- アスペクト比
-        If rbDisplay43.Checked Then SetRegistry("VIDEO_ASPECT", "1") Else SetRegistry("VIDEO_ASPECT", "2")
+        If rbDisplay43.Checked Then SetRegistry("VIDEO_ASPECT", Constant.VIDEO_ASPECT_43) Else SetRegistry("VIDEO_ASPECT", Constant.VIDEO_ASPECT_169)
 
         '-- 取込サイズ
         If rbSizeL.Checked Then
@@ -122,22 +122,22 @@ Public Class FormOption
             ' height is width×3/4 for 4:3 or width×9/16 for 16:9. For example, 640 gives 640x480
             ' or 640x360. FormOption_Load matches these exact strings.
             If rbDisplay43.Checked Then
-                SetRegistry("VIDEO_QUALITY", "480x360")
+                SetRegistry("VIDEO_QUALITY", Constant.GAMEN_SIZE_L_43)
             Else
-                SetRegistry("VIDEO_QUALITY", "480x270")
+                SetRegistry("VIDEO_QUALITY", Constant.GAMEN_SIZE_L_169)
             End If
         Else
             If rbSizeH.Checked Then
                 If rbDisplay43.Checked Then
-                    SetRegistry("VIDEO_QUALITY", "1280x960")
+                    SetRegistry("VIDEO_QUALITY", Constant.GAMEN_SIZE_H_43)
                 Else
-                    SetRegistry("VIDEO_QUALITY", "1280x720")
+                    SetRegistry("VIDEO_QUALITY", Constant.GAMEN_SIZE_H_169)
                 End If
             Else
                 If rbDisplay43.Checked Then
-                    SetRegistry("VIDEO_QUALITY", "640x480")
+                    SetRegistry("VIDEO_QUALITY", Constant.GAMEN_SIZE_M_43)
                 Else
-                    SetRegistry("VIDEO_QUALITY", "640x360")
+                    SetRegistry("VIDEO_QUALITY", Constant.GAMEN_SIZE_M_169)
                 End If
             End If
         End If
