@@ -112,15 +112,14 @@ Public Class FormSelectMovie
 
             Dim pcbx(fileList.Length - 1) As PictureBox
             Dim lbl(fileList.Length - 1) As Label
-            Dim lbl2(fileList.Length - 1) As Label
 
-            Dim cp As Integer = 0
+            Dim videoCount As Integer = 0
             Dim wsize As Integer = 160
             Dim hsize As Integer = 90
-            Dim ws As Integer = 0
+            Dim posX As Integer = 0
             ' Starts one row above the panel so that the first item's row step lands it at y =
             ' -110 + 120 = 10.
-            Dim hs As Integer = (hsize * (-1)) - 20
+            Dim posY As Integer = (hsize * (-1)) - 20
 
             For i As Integer = 0 To fileList.Length - 1
 
@@ -130,10 +129,10 @@ Public Class FormSelectMovie
                 ' Order matters: step right first, then reset when i Mod 4 = 0 starts a new row.
                 ' This gives four columns at x = 15, 195, 375 and 555, with rows 120 apart for the
                 ' 90-high image plus its caption.
-                ws = ws + (wsize + 20)
+                posX = posX + (wsize + 20)
                 If i Mod 4 = 0 Then
-                    ws = 15
-                    hs = hs + (hsize + 30)
+                    posX = 15
+                    posY = posY + (hsize + 30)
                 End If
 
                 'PictureBox
@@ -142,7 +141,7 @@ Public Class FormSelectMovie
                 ' double-click read it, and SetVideo appends ".avi" again.
                 pcbx(i).Name = name
                 pcbx(i).Size = New System.Drawing.Size(wsize, hsize)
-                pcbx(i).Location = New System.Drawing.Point(ws, hs)
+                pcbx(i).Location = New System.Drawing.Point(posX, posY)
                 pcbx(i).SizeMode = PictureBoxSizeMode.StretchImage
                 pcbx(i).Cursor = Cursors.Hand
                 AddHandler pcbx(i).Click, AddressOf ThumbNails_Click
@@ -161,9 +160,9 @@ Public Class FormSelectMovie
                 lbl(i).Text = name
                 lbl(i).Font = New Font("MS UI Gothic", 9.5, FontStyle.Regular)
                 lbl(i).Size = New Size(wsize - 6, 18)
-                lbl(i).Location = New Point(ws + 3, hs + hsize + 1)
+                lbl(i).Location = New Point(posX + 3, posY + hsize + 1)
 
-                cp = cp + 1
+                videoCount = videoCount + 1
 
             Next
 
@@ -173,7 +172,7 @@ Public Class FormSelectMovie
             pnVideoList.Controls.AddRange(lbl)
 
             ' With no files, the message stays visible with the empty-list text.
-            If cp = 0 Then
+            If videoCount = 0 Then
                 lbPanelMsg.Text = Language.SelectMovie_lbPanelMsg2_Text(intLang)
             Else
                 lbPanelMsg.Visible = False

@@ -213,23 +213,23 @@ Public Class FormSelectVideo
                 btConvertAll.Enabled = False
                 Me.Refresh()
 
-                Dim files As String
+                Dim strFile As String
                 ' 選択されたすべてのファイル名に対し処理を行う
-                For Each files In dlg.FileNames
+                For Each strFile In dlg.FileNames
 
                     Dim strFileName As String
-                    strFileName = Path.GetFileName(files)
+                    strFileName = Path.GetFileName(strFile)
 
                     ' ファイルコピー (as on a drop)
                     Try
-                        If Path.GetFullPath(files) <> Path.GetFullPath(Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName)) Then
-                            File.Copy(files, Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName), True)
+                        If Path.GetFullPath(strFile) <> Path.GetFullPath(Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName)) Then
+                            File.Copy(strFile, Path.Combine(GetRegistry("MAIN_DIRECTORY"), strFileName), True)
                         End If
                     Catch ex As Exception
                         ShowMsgBox(Language.Msg_M0040(intLang), intLang)
                     End Try
 
-                Next files
+                Next strFile
 
             End If
 
@@ -315,7 +315,7 @@ Public Class FormSelectVideo
         Dim cproc As Process
         Dim strModule As String
         Dim strSaveDirectory As String
-        Dim strVideoBuck As String
+        Dim strVideoBackup As String
         Dim strThumbsDirectory As String
         Dim strNewFileName As String
         Dim strSource As String
@@ -331,8 +331,8 @@ Public Class FormSelectVideo
         If System.IO.Directory.Exists(strThumbsDirectory) = False Then System.IO.Directory.CreateDirectory(strThumbsDirectory)
 
         'バックアップ用のディレクトリ
-        strVideoBuck = Path.Combine(GetRegistry("MAIN_DIRECTORY"), Constant.BACKUP_DIR_NAME)
-        If System.IO.Directory.Exists(strVideoBuck) = False Then System.IO.Directory.CreateDirectory(strVideoBuck)
+        strVideoBackup = Path.Combine(GetRegistry("MAIN_DIRECTORY"), Constant.BACKUP_DIR_NAME)
+        If System.IO.Directory.Exists(strVideoBackup) = False Then System.IO.Directory.CreateDirectory(strVideoBackup)
 
         'ファイル名を指定する
         strNewFileName = ""
@@ -367,7 +367,7 @@ Public Class FormSelectVideo
             """" & strSource & """ " _
             & """" & strDestination & """ " _
             & """" & GetRegistry("VIDEO_QUALITY") & """ " _
-            & """" & strVideoBuck & """ " _
+            & """" & strVideoBackup & """ " _
             & """" & strThumbNails & """"
         cproc.StartInfo.WindowStyle = ProcessWindowStyle.Hidden
 
@@ -715,7 +715,7 @@ Public Class FormSelectVideo
     Private Sub ThumbNails_Cap_Click(ByVal sender As Object, _
                                      ByVal e As System.EventArgs)
 
-        Dim strFiles As String
+        Dim strFileName As String
 
         If ShowConfirm(CType(sender, Button).Name.Substring(3) & Language.Msg_C0070(intLang), intLang) = True Then
 
@@ -726,16 +726,16 @@ Public Class FormSelectVideo
             ReDim cFormWaitDialog.strConvertFile(0 To 1)
 
             ' Drops the "cap" prefix to get back the file name.
-            strFiles = CType(sender, Button).Name.Substring(3)
+            strFileName = CType(sender, Button).Name.Substring(3)
 
-            If Path.GetExtension(strFiles).ToLower = ".mts" Or _
-                Path.GetExtension(strFiles).ToLower = ".m2ts" Or _
-                Path.GetExtension(strFiles).ToLower = ".mp4" Or _
-                Path.GetExtension(strFiles).ToLower = ".mov" Or _
-                Path.GetExtension(strFiles).ToLower = ".mpeg" Or _
-                Path.GetExtension(strFiles).ToLower = ".mpg" Then
+            If Path.GetExtension(strFileName).ToLower = ".mts" Or _
+                Path.GetExtension(strFileName).ToLower = ".m2ts" Or _
+                Path.GetExtension(strFileName).ToLower = ".mp4" Or _
+                Path.GetExtension(strFileName).ToLower = ".mov" Or _
+                Path.GetExtension(strFileName).ToLower = ".mpeg" Or _
+                Path.GetExtension(strFileName).ToLower = ".mpg" Then
 
-                Call ConvertAVI(strFiles, 0, True)
+                Call ConvertAVI(strFileName, 0, True)
 
             End If
 
