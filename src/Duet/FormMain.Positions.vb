@@ -374,14 +374,14 @@ Partial Public Class FormMain
                 If NO = 0 Then
                     PointB = PointA
                 Else
-                    Dim iPointA = DirectCast(Controls.Find("txPointA" & NO - 1, True)(0), TextBox).Text
-                    Dim iPointB = DirectCast(Controls.Find("txPointB" & NO - 1, True)(0), TextBox).Text
+                    Dim prevPointA = DirectCast(Controls.Find("txPointA" & NO - 1, True)(0), TextBox).Text
+                    Dim prevPointB = DirectCast(Controls.Find("txPointB" & NO - 1, True)(0), TextBox).Text
 
-                    If iPointA <> "" And iPointB <> "" Then
+                    If prevPointA <> "" And prevPointB <> "" Then
                         ' The missing B point keeps the A-to-B offset of the previous sector.
                         ' Example: A9=20.0 and B9=22.0 with A10=30.5 give B10 = 30.5 - 20.0 + 22.0
                         ' = 32.5.
-                        dblPoint = CDbl(PointA) - CDbl(iPointA) + CDbl(iPointB)
+                        dblPoint = CDbl(PointA) - CDbl(prevPointA) + CDbl(prevPointB)
                         PointB = dblPoint.ToString()
                     ElseIf txPointA0.Text <> "" And txPointB0.Text <> "" Then
                         dblPoint = CDbl(PointA) - CDbl(txPointA0.Text) + CDbl(txPointB0.Text)
@@ -400,13 +400,13 @@ Partial Public Class FormMain
                 If NO = 0 Then
                     PointA = PointB
                 Else
-                    Dim iPointA = DirectCast(Controls.Find("txPointA" & NO - 1, True)(0), TextBox).Text
-                    Dim iPointB = DirectCast(Controls.Find("txPointB" & NO - 1, True)(0), TextBox).Text
+                    Dim prevPointA = DirectCast(Controls.Find("txPointA" & NO - 1, True)(0), TextBox).Text
+                    Dim prevPointB = DirectCast(Controls.Find("txPointB" & NO - 1, True)(0), TextBox).Text
 
-                    If iPointA <> "" And iPointB <> "" Then
+                    If prevPointA <> "" And prevPointB <> "" Then
                         ' This mirrors the A-to-B case: A is derived from B using the previous
                         ' sector's offset. For example, B10=32.5, B9=22.0 and A9=20.0 give 30.5.
-                        dblPoint = CDbl(PointB) - CDbl(iPointB) + CDbl(iPointA)
+                        dblPoint = CDbl(PointB) - CDbl(prevPointB) + CDbl(prevPointA)
                         PointA = dblPoint.ToString()
                     ElseIf txPointA0.Text <> "" And txPointB0.Text <> "" Then
                         dblPoint = CDbl(PointB) - CDbl(txPointB0.Text) + CDbl(txPointA0.Text)

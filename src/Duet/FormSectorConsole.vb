@@ -49,9 +49,9 @@ Public Class FormSectorConsole
             ' would repeat one value through every field. Field 18's old text is lost.
             For i = 17 To intTargetSector Step -1
 
-                Dim t1 = CType(FormMain.Controls.Find("txPoint" & strTargetSide & i, True)(0), TextBox)
-                Dim t2 = CType(FormMain.Controls.Find("txPoint" & strTargetSide & (i + 1), True)(0), TextBox)
-                t2.Text = t1.Text
+                Dim source = CType(FormMain.Controls.Find("txPoint" & strTargetSide & i, True)(0), TextBox)
+                Dim dest = CType(FormMain.Controls.Find("txPoint" & strTargetSide & (i + 1), True)(0), TextBox)
+                dest.Text = source.Text
             Next
             Dim target = CType(FormMain.Controls.Find("txPoint" & strTargetSide & intTargetSector, True)(0), TextBox)
             target.Text = ""
@@ -67,9 +67,9 @@ Public Class FormSectorConsole
             ' Runs upward so each field takes its successor's text before that successor changes.
             For i = intTargetSector To 17
 
-                Dim t1 = CType(FormMain.Controls.Find("txPoint" & strTargetSide & (i + 1), True)(0), TextBox)
-                Dim t2 = CType(FormMain.Controls.Find("txPoint" & strTargetSide & i, True)(0), TextBox)
-                t2.Text = t1.Text
+                Dim source = CType(FormMain.Controls.Find("txPoint" & strTargetSide & (i + 1), True)(0), TextBox)
+                Dim dest = CType(FormMain.Controls.Find("txPoint" & strTargetSide & i, True)(0), TextBox)
+                dest.Text = source.Text
             Next
 
             Dim target = CType(FormMain.Controls.Find("txPoint" & strTargetSide & 18, True)(0), TextBox)
