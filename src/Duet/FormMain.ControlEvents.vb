@@ -8,10 +8,6 @@ Partial Public Class FormMain
 
 #End Region
 
-#Region "Private Variables"
-
-#End Region
-
 #Region "Control Events"
 
     'Play
@@ -232,7 +228,7 @@ Partial Public Class FormMain
             Dim WinDir As String = Environment.ExpandEnvironmentVariables("%windir%")
             ' The path comes from %windir%, so it works whatever drive Windows is on.
             Dim MMCPath As String = System.IO.Path.Combine(WinDir, "system32\compmgmt.msc")
-            Dim objProcess As Process = Process.Start(MMCPath)
+            Process.Start(MMCPath)
         Catch ex As Exception
             ' Any launch failure shows this message.
             Common.ShowMsgBox(Language.Msg_M0150(intLang), intLang)

@@ -8,7 +8,7 @@ Namespace DUET
 Partial Public Class FormMain
     Inherits System.Windows.Forms.Form
 
-#Region " Property "
+#Region " Layout "
     ''' <summary>
     ''' In a window narrower than 1280 the B sector buttons form one row of 30 px buttons after the
     ''' 50 px btSectorB0. For example, B1 starts at x = 50 and B15 at x = 470, ending at the panel's
@@ -218,7 +218,7 @@ Partial Public Class FormMain
     End Sub 'StartVideo
 #End Region
 
-#Region " Slect file "
+#Region " Select file "
     Private Sub btnSelectFile1_Click(sender As System.Object, e As System.EventArgs) Handles btnSelectFile1.Click
         Try
             ' The clips are expected under MAIN_DIRECTORY in a folder named by the picked date as
@@ -254,7 +254,6 @@ Partial Public Class FormMain
             Dim _folder As String = Path.Combine(Common.GetRegistry("MAIN_DIRECTORY"), dtpFolderDate.Value.ToString("yyyyMMdd"))
             Dim _FileDlg As New OpenFileDialog() 'OpenFileDialogクラスのインスタンスを作成
 
-            _FileDlg.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Personal) '現在のディレクトリを表示する
             _FileDlg.InitialDirectory = _folder
             _FileDlg.Filter = "aviファイル(*.avi)|*.avi" '表示されるファイルのフィルタを設定する
             _FileDlg.FilterIndex = 2
