@@ -43,11 +43,11 @@ Public Class FormSelectMovie
         For Each c As Control In pnVideoList.Controls
             If TypeOf c Is PictureBox Then
                 'PictureBoxのCreateGraphicsメソッドを呼び出す
-                Dim g As Graphics = CType(c, PictureBox).CreateGraphics()
+                Dim g As Graphics = c.CreateGraphics()
                 '境界線を描く白いペンオブジェクトを作成
                 Dim p As New Pen(Color.White, 3)
                 'PictureBoxの境界線を描画
-                g.DrawRectangle(p, New Rectangle(New Point(0, 0), New Size(CType(c, PictureBox).Size.Width - 3, CType(c, PictureBox).Size.Height - 3)))
+                g.DrawRectangle(p, New Rectangle(New Point(0, 0), New Size(c.Size.Width - 3, c.Size.Height - 3)))
                 'リソースを解放する
                 p.Dispose()
                 g.Dispose()
@@ -201,11 +201,11 @@ Public Class FormSelectMovie
                 ' colour.
                 If TypeOf c Is PictureBox Then
                     'PictureBoxのCreateGraphicsメソッドを呼び出す
-                    Dim g As Graphics = CType(c, PictureBox).CreateGraphics()
+                    Dim g As Graphics = c.CreateGraphics()
                     '境界線を描く白いペンオブジェクトを作成
                     Dim p As New Pen(Color.White, 3)
                     'PictureBoxの境界線を描画
-                    g.DrawRectangle(p, New Rectangle(New Point(0, 0), New Size(CType(c, PictureBox).Size.Width - 3, CType(c, PictureBox).Size.Height - 3)))
+                    g.DrawRectangle(p, New Rectangle(New Point(0, 0), New Size(c.Size.Width - 3, c.Size.Height - 3)))
                     'リソースを解放する
                     p.Dispose()
                     g.Dispose()
@@ -214,7 +214,7 @@ Public Class FormSelectMovie
 
 
             'PictureBoxのCreateGraphicsメソッドを呼び出す
-            Dim g2 As Graphics = (DirectCast(sender, PictureBox)).CreateGraphics()
+            Dim g2 As Graphics = pcbx.CreateGraphics()
             '選択色のペンオブジェクトを作成
             Dim p2 As New Pen(cColor, 3)
             'PictureBoxの境界線を描画
