@@ -263,9 +263,14 @@ Public Class VideoTests
         UI.Run(Sub() Raise(UI.Main.ControlBarA.pbProgress, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 50, 4, 0)))
         Dim bar As ControlBar = UI.Main.ControlBarA
         Assert.Equal(20.0 * 50 / UI.Run(Function() bar.pbBack.Right - bar.pbMark.Width / 2), Position("A"), 6)
-        ' So does a click on the bar's frame.
-        UI.Run(Sub() Raise(bar.pbWaku, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, 25, 4, 0)))
-        Assert.Equal(20.0 * 25 / UI.Run(Function() bar.pbBack.Right - bar.pbMark.Width / 2), Position("A"), 6)
+        ' So does a click on the bar's frame, which starts inside the bar: its right end reaches
+        ' the clip's end, and a click under the bar's centre about half of it.
+        Dim frameX As Integer = UI.Run(Function() bar.pbBack.Width - bar.pbWaku.Left - 1)
+        UI.Run(Sub() Raise(bar.pbWaku, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, frameX, 4, 0)))
+        Assert.Equal(20.0, Position("A"), 6)
+        frameX = UI.Run(Function() bar.pbBack.Width \ 2 - bar.pbWaku.Left)
+        UI.Run(Sub() Raise(bar.pbWaku, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, frameX, 4, 0)))
+        Assert.Equal(10.0, Position("A"), 0)
         ' A bar with no length keeps its marker at the start.
         UI.Run(Sub() bar.Duration = 0)
         Assert.Equal(0, UI.Run(Function() bar.pbMark.Left))

@@ -143,8 +143,9 @@ Public Class ControlBar
     'pbWaku MouseUp
     Private Sub pbWaku_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbWaku.MouseUp
         If e.Button <> Windows.Forms.MouseButtons.Left Then Return
-        ' With the designer sizes this divisor is 101, as for pbProgress and the marker.
-        dblPosition = dblDuration * (e.X / ((pbBack.Left + pbBack.Width - pbMark.Width) + (pbMark.Width / 2)))
+        ' The frame starts 4 px inside the bar, so with the designer sizes its clicks are scaled
+        ' over 4+101-8-4 = 93, and a click at X 93 or more reaches Duration.
+        dblPosition = dblDuration * (e.X / ((pbBack.Left + pbBack.Width - pbMark.Width) - (pbMark.Width / 2)))
         setPosition()
         Me.Refresh()
         RaiseEvent Event_Change()
